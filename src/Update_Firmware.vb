@@ -1,0 +1,10 @@
+Public Class Update_Firmware
+
+    Private Sub BtnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCancel.Click
+        Dim Msg As Short
+        ' The reply fits in a Short because Option Strict is off.
+        Msg = MsgBox("do you want to cancel", MsgBoxStyle.YesNo, "Confirmation")
+        If Msg = vbYes Then
+        End If
+    End Sub
+End Class
