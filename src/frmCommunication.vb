@@ -155,14 +155,14 @@ Public Class frmCommunication
     End Sub
 
     ''' <summary>
-    ''' Unlike the other uploads, the logo file is not rebuilt here; whatever Logo.txt is in the
+    ''' Unlike the other uploads, the logo file is not rebuilt here; whatever LOGO.txt is in the
     ''' textfile folder is sent as it stands.
     ''' </summary>
     Private Sub btnGPRS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGPRS.Click
         If cmbPort.Text.Length > 0 Then
 
             Dim objcopy As New PC2M.PC2M()
-            objcopy.UploadData(gAppPath & "\textfile\Logo.txt", cmbPort.Text, gBaudRate)
+            objcopy.UploadData(gAppPath & "\textfile\LOGO.txt", cmbPort.Text, gBaudRate)
 
             MsgBox("Data Send Successfully")
         End If

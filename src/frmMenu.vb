@@ -235,7 +235,7 @@ Public Class frmMenu
     End Sub
 
     Private Sub Menu_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
+        ReadIniFile()
     End Sub
 
     ''' <summary>
