@@ -111,7 +111,11 @@ Friend NotInheritable Class UI
     ''' Clicks a control as the user does, for those that have no PerformClick.
     ''' </summary>
     Friend Shared Sub Click(ByVal ctl As Control)
-        GetType(Control).GetMethod("OnClick", Flags).Invoke(ctl, {EventArgs.Empty})
+        Fire(ctl, "OnClick", EventArgs.Empty)
+    End Sub
+
+    Friend Shared Sub Fire(ByVal ctl As Control, ByVal handler As String, ByVal args As EventArgs)
+        GetType(Control).GetMethod(handler, Flags).Invoke(ctl, {args})
     End Sub
 
     ''' <summary>
@@ -153,7 +157,7 @@ Friend NotInheritable Class UI
             If Directory.Exists(Path.Combine(AppDir, dir)) Then Directory.Delete(Path.Combine(AppDir, dir), True)
             Directory.CreateDirectory(Path.Combine(AppDir, dir))
         Next
-        Using cnn As New SqliteConnection("Data Source=" & Path.Combine(AppDir, "data", "DATA.MDB"))
+        Using cnn As New SqliteConnection("Data Source=" & Path.Combine(AppDir, "data", "DATA.MDB") & ";Journal Mode=WAL")
             cnn.Open()
             Using cmd As SqliteCommand = cnn.CreateCommand()
                 cmd.CommandText = File.ReadAllText(Path.Combine(AppDir, "schema.sql"))
@@ -169,11 +173,47 @@ Friend NotInheritable Class UI
     ''' </summary>
     Friend Shared Function Query(ByVal sql As String) As DataTable
         Dim dt As New DataTable
-        Using cnn As New SqliteConnection("Data Source=" & Path.Combine(AppDir, "data", "DATA.MDB"))
+        Using cnn As New SqliteConnection("Data Source=" & Path.Combine(AppDir, "data", "DATA.MDB") & ";Journal Mode=WAL")
             Using da As New SqliteDataAdapter(sql, cnn)
                 da.Fill(dt)
             End Using
         End Using
         Return dt
+    End Function
+
+    Friend Shared Sub Exec(ByVal sql As String)
+        Query(sql)
+    End Sub
+End Class
+
+''' <summary>
+''' Each test starts, and leaves, with no screen open and the program's folder laid anew.
+''' </summary>
+Public MustInherit Class ScreenTest
+    Implements IDisposable
+
+    Protected Sub New()
+        UI.Reset()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        UI.Reset()
+    End Sub
+
+    Friend Shared ReadOnly Property Forms As GARNENO.My.MyProject.MyForms
+        Get
+            Return GARNENO.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The rows that a grid shows, less the empty one for a new row.
+    ''' </summary>
+    Friend Shared Function Shown(ByVal grid As DataGridView) As List(Of DataGridViewRow)
+        Return grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).ToList()
+    End Function
+
+    Protected Shared Function TextFile(ByVal name As String) As String
+        Return IO.File.ReadAllText(IO.Path.Combine(UI.AppDir, "textfile", name))
     End Function
 End Class

@@ -47,10 +47,10 @@ Namespace Global.System.Data.OleDb
                     Next
                 End If
             Else
-                Sqlite = New SqliteConnection("Data Source=" & source & ";FailIfMissing=True")
+                ' The WAL journal lets a reader left open on one connection stand beside a write on
+                ' another, as with Jet.
+                Sqlite = New SqliteConnection("Data Source=" & source & ";FailIfMissing=True;Journal Mode=WAL")
                 Sqlite.Open()
-                ' WAL lets a reader left open on one connection stand beside a write on another.
-                Execute("PRAGMA journal_mode=WAL")
             End If
         End Sub
 

@@ -1,0 +1,96 @@
+Public Class ItemTests
+    Inherits ScreenTest
+
+    Public Sub New()
+        UI.Exec("insert into Units(UCode,UName,UmName,USymbol,UFrac) values (1,'KG','KG','kg',1), (2,'PCS','PCS','pc',0)")
+    End Sub
+
+    Private Shared ReadOnly Property Form As ItemManagement
+        Get
+            Return Forms.ItemManagement
+        End Get
+    End Property
+
+    Private Shared Sub AddItem(ByVal name As String, ByVal unitIndex As Integer)
+        UI.Run(Sub()
+                   Form.BtnAddItem.PerformClick()
+                   Form.TxtItemName.Text = name
+                   Form.CmbItemUnit.SelectedIndex = unitIndex
+                   Form.TxtRate1.Text = "12.5"
+                   Form.TxtBarcode.Text = "8901"
+               End Sub)
+        UI.Answers.Enqueue(DialogResult.OK)
+        UI.Run(Sub() Form.btnSave.PerformClick())
+    End Sub
+
+    <Fact>
+    Public Sub AddEditAndDeleteKeepTheItemsAndTheirTextFiles()
+        UI.Run(Sub() Form.Show())
+        AddItem("rice", 1)
+        Dim row As DataRow = UI.Query("select * from ItemManagement").Rows.Cast(Of DataRow).Single()
+        Assert.Equal({1L, "RICE", 2L, 12.5}, {row("ItemCode"), row("ItemName"), row("ItemUnit"), row("Rate1")})
+        UI.Run(Sub()
+                   Assert.Equal("Total Items:1", Form.lblTotQty.Text)
+                   Assert.Equal(1, Shown(Form.DataGridView1).Count)
+               End Sub)
+        Assert.Contains("0001,RICE                      ,", TextFile("PRODUCTS.txt"))
+        Assert.Contains("0001,8901                @", TextFile("BARCODE.txt"))
+
+        UI.Run(Sub()
+                   UI.Fire(Form.DataGridView1, "OnDoubleClick", EventArgs.Empty)
+                   Assert.Equal("RICE", Form.TxtItemName.Text)
+                   Assert.Equal(1, Form.CmbItemUnit.SelectedIndex)
+                   Form.BtnEdit.PerformClick()
+                   Form.TxtItemName.Text = "basmati"
+               End Sub)
+        UI.Answers.Enqueue(DialogResult.OK)
+        UI.Run(Sub() Form.btnSave.PerformClick())
+        Assert.Equal("BASMATI", UI.Query("select ItemName from ItemManagement where ItemCode=1").Rows.Cast(Of DataRow).Single()(0))
+        Assert.Contains("0001,BASMATI", TextFile("PRODUCTS.txt"))
+
+        UI.Run(Sub() UI.Fire(Form.DataGridView1, "OnDoubleClick", EventArgs.Empty))
+        UI.Answers.Enqueue(DialogResult.OK)
+        UI.Run(Sub() Form.BtnDelete.PerformClick())
+        Assert.Equal(0, UI.Query("select * from ItemManagement").Rows.Count)
+        UI.Run(Sub() Assert.Equal("Total Items:0", Form.lblTotQty.Text))
+    End Sub
+
+    <Fact>
+    Public Sub SearchFiltersByNameAndRefreshShowsAll()
+        UI.Run(Sub() Form.Show())
+        AddItem("rice", 0)
+        AddItem("sugar", 0)
+        UI.Run(Sub()
+                   Form.TxtSearchItemName.Text = "ug"
+                   Form.BtnSearch.PerformClick()
+                   Assert.Equal({"SUGAR"}, Shown(Form.DataGridView1).Select(Function(r) r.Cells(1).Value.ToString))
+                   Form.BtnRefresh.PerformClick()
+                   Assert.Equal(2, Shown(Form.DataGridView1).Count)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SaveWithNoUnitChosenChangesNothing()
+        UI.Exec("delete from Units")
+        UI.Run(Sub()
+                   Form.Show()
+                   Form.BtnAddItem.PerformClick()
+                   Form.TxtItemName.Text = "rice"
+                   Form.btnSave.PerformClick()
+               End Sub)
+        Assert.Contains("Please Select Unit!!!", UI.Shown)
+        Assert.Equal(0, UI.Query("select * from ItemManagement").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub SendUploadsProducts()
+        UI.Run(Sub() Form.Show())
+        AddItem("rice", 0)
+        UI.Run(Sub()
+                   Form.cmbPort.Text = "BBP"
+                   Form.ToolStripBtnprint.PerformClick()
+               End Sub)
+        Assert.Equal(TextFile("PRODUCTS.txt"), IO.File.ReadAllText(IO.Path.Combine(UI.Machine, "PRODUCTS.txt")))
+        Assert.Contains("Data Send Successfully", UI.Shown)
+    End Sub
+End Class
