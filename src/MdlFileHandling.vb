@@ -541,8 +541,8 @@ L0:
                 varData = varData & objData.Item("UCode").ToString & "," & objData.Item("UName").ToString & "," & objData.Item("UmName").ToString & "," & objData.Item("USymbol").ToString & "," & objData.Item("UFrac").ToString & vbNewLine
             End While
             objData.Close()
-            If File.Exists(gPenDrive) Then File.Delete(gPenDrive)
-            File.AppendAllText(gPenDrive, varData)
+            If File.Exists(TextFile) Then File.Delete(TextFile)
+            File.AppendAllText(TextFile, varData)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
@@ -572,7 +572,7 @@ L0:
                     If mCounter > 1 Then
                         If Val(strArr(0).ToString) > 0 Then
                             tDataRtn.ExecNoQry("delete from itemmanagement where ItemCode=" & Val(strArr(0).ToString))
-                            tDataRtn.ExecNoQry(" Insert Into itemmanagement(ItemCode,ItemName,UName,ItemUnit,Vat,STax,Discount,Rate1,rate2,rate3,Flag,Stock)  values(" & Val(strArr(0).ToString) & ",'" & Mid(strArr(1).ToString.ToUpper.Trim, 1, 20).Replace("'", "''") & "','" & Mid(strArr(1).ToString.Trim, 1, 32).Replace("'", "''") & "'," & Val(strArr(3).ToString) & "," & Val(strArr(4).ToString) & "," & Val(strArr(5).ToString) & "," & Val(strArr(6).ToString) & "," & Val(strArr(7).ToString) & "," & Val(strArr(8).ToString) & "," & Val(strArr(9).ToString) & ",'" & Val(strArr(10).ToString) & "'," & Val(Trim(strArr(11).ToString)) & ")")
+                            tDataRtn.ExecNoQry(" Insert Into itemmanagement(ItemCode,ItemName,UName,ItemUnit,Vat,STax,Discount,Rate1,rate2,rate3,Flag,Stock)  values(" & Val(strArr(0).ToString) & ",'" & Mid(strArr(1).ToString.ToUpper.Trim, 1, 20).Replace("'", "''") & "','" & Mid(strArr(2).ToString.Trim, 1, 32).Replace("'", "''") & "'," & Val(strArr(3).ToString) & "," & Val(strArr(4).ToString) & "," & Val(strArr(5).ToString) & "," & Val(strArr(6).ToString) & "," & Val(strArr(7).ToString) & "," & Val(strArr(8).ToString) & "," & Val(strArr(9).ToString) & ",'" & Val(strArr(10).ToString) & "'," & Val(Trim(strArr(11).ToString)) & ")")
                         End If
                     End If
                     mCounter += 1
@@ -604,7 +604,7 @@ L0:
                     If mCounter > 1 Then
                         If Val(strArr(0).ToString) > 0 Then
                             tDataRtn.ExecNoQry("delete from Units where ucode=" & Val(strArr(0).ToString))
-                            tDataRtn.ExecNoQry(" Insert Into Units(UCode,UName,UmName,USymbol,UFrac)  values(" & Val(strArr(0).ToString) & ",'" & Mid(strArr(1).ToString.Trim, 1, 20).Replace("'", "''") & "','" & RetStrin(strArr(1).ToString.Trim, 15).Replace("'", "''") & "','" & Mid(strArr(3).ToString.Trim, 1, 5).Replace("'", "''") & "'," & Val(strArr(4).ToString) & ")")
+                            tDataRtn.ExecNoQry(" Insert Into Units(UCode,UName,UmName,USymbol,UFrac)  values(" & Val(strArr(0).ToString) & ",'" & Mid(strArr(1).ToString.Trim, 1, 20).Replace("'", "''") & "','" & RetStrin(strArr(2).ToString.Trim, 15).Replace("'", "''") & "','" & Mid(strArr(3).ToString.Trim, 1, 5).Replace("'", "''") & "'," & Val(strArr(4).ToString) & ")")
                         End If
                     End If
                     mCounter += 1

@@ -521,7 +521,7 @@ Errhand:
             Dim TargetFilePath As String = Mid(gPenDrive, 1, 3) & gImpExpUnitFile
             Dim DotLoc As Integer = InStr(TargetFilePath, ".") + 1
             If (UCase(Mid(TargetFilePath.Trim, DotLoc, 4)) <> "XLS") And (UCase(Mid(TargetFilePath.Trim, DotLoc, 4)) <> "XLSX") Then
-                ExpUnit_TextFile(gPenDrive)
+                ExpUnit_TextFile(TargetFilePath.Trim)
                 MsgBox("Export Data Successfully!!!", , "")
             Else
                 ExpUnit(TargetFilePath.Trim)

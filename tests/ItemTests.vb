@@ -93,4 +93,19 @@ Public Class ItemTests
         Assert.Equal(TextFile("PRODUCTS.txt"), IO.File.ReadAllText(IO.Path.Combine(UI.Machine, "PRODUCTS.txt")))
         Assert.Contains("Data Send Successfully", UI.Shown)
     End Sub
+
+    <Fact>
+    Public Sub StockSearchListsItemCodesAndNames()
+        UI.Exec("insert into ItemManagement(ItemCode,ItemName) values (1,'RICE')")
+        UI.Run(Sub()
+                   Dim f = Forms.Stock_Detail
+                   f.Show()
+                   f.BtnSearch.PerformClick()
+                   Assert.Equal({"enter name to search"}, UI.Shown)
+                   f.TxtSearchItemName.Text = "RICE"
+                   f.BtnSearch.PerformClick()
+                   Assert.Equal({"ItemCode", "ItemName"}, f.DataGridView1.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.HeaderText))
+                   Assert.Equal({"1|RICE"}, Shown(f.DataGridView1).Select(Function(r) r.Cells(0).Value.ToString & "|" & r.Cells(1).Value.ToString))
+               End Sub)
+    End Sub
 End Class

@@ -15,6 +15,7 @@ Friend NotInheritable Class UI
     Friend Shared ReadOnly Shown As New List(Of String)
     Private Shared ReadOnly Faults As New List(Of String)
     Private Shared ReadOnly Handled As New HashSet(Of Form)
+    Private Shared ShippedIni As String
     Private Shared ReadOnly Flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
 
     Private Shared Sub Launch()
@@ -71,6 +72,12 @@ Friend NotInheritable Class UI
     Friend Shared Sub Run(ByVal action As Action)
         Wait(Start(action))
     End Sub
+
+    Friend Shared Function [Get](Of T)(ByVal fn As Func(Of T)) As T
+        Dim result As T
+        Run(Sub() result = fn())
+        Return result
+    End Function
 
     Private Shared Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
@@ -138,7 +145,7 @@ Friend NotInheritable Class UI
 
     ''' <summary>
     ''' Closes every screen, and lays the program's folder anew: a new database from the shipped
-    ''' schema, empty textfile and Backup folders, and an empty machine.
+    ''' schema, the shipped Config.ini, empty textfile and Backup folders, and an empty machine.
     ''' </summary>
     Friend Shared Sub Reset()
         Run(Sub()
@@ -153,7 +160,7 @@ Friend NotInheritable Class UI
         Answers.Clear()
         Shown.Clear()
         Faults.Clear()
-        For Each dir As String In {"data", "textfile", "Backup", "BBP"}
+        For Each dir As String In {"data", "textfile", "Backup", "BBP", "PD"}
             If Directory.Exists(Path.Combine(AppDir, dir)) Then Directory.Delete(Path.Combine(AppDir, dir), True)
             Directory.CreateDirectory(Path.Combine(AppDir, dir))
         Next
@@ -164,6 +171,8 @@ Friend NotInheritable Class UI
                 cmd.ExecuteNonQuery()
             End Using
         End Using
+        If ShippedIni Is Nothing Then ShippedIni = File.ReadAllText(Path.Combine(AppDir, "Config.ini"))
+        File.WriteAllText(Path.Combine(AppDir, "Config.ini"), ShippedIni)
         GARNENO.mdlvariable.gPenDrive = ""
         GARNENO.mdlvariable.ReadIniFile()
     End Sub

@@ -1,0 +1,80 @@
+Public Class UnitTests
+    Inherits ScreenTest
+
+    Private Shared ReadOnly Property Form As frmUnit
+        Get
+            Return Forms.frmUnit
+        End Get
+    End Property
+
+    Private Shared Function Units() As String()
+        Return UI.Query("select UCode,UName,UmName,USymbol,UFrac from Units order by UCode").Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub AddEditAndDeleteKeepTheUnitsAndUnitsText()
+        UI.Exec("insert into Units values (4,'KG','KILO','kg',1)")
+        UI.Run(Sub()
+                   Form.Show()
+                   Assert.Equal(1, Shown(Form.DataGridView_Users).Count)
+                   Form.Btn_Add.PerformClick()
+                   Assert.Equal("5", Form.txtUCode.Text)
+                   Form.txtUName.Text = "LTR"
+                   Form.txtUMName.Text = "LITRE"
+                   Form.txtUSymbol.Text = "l"
+                   Form.CheckBox1.Checked = True
+               End Sub)
+        UI.Answers.Enqueue(DialogResult.OK)
+        UI.Run(Sub() Form.Btn_update.PerformClick())
+        Assert.Equal({"4|KG|KILO|kg|1", "5|LTR|LITRE|l|1"}, Units())
+        Assert.Contains("05,LTR                 ,LITRE          ,l    ,1@", TextFile("UNITS.txt"))
+
+        UI.Run(Sub()
+                   Form.DataGridView_Users.CurrentCell = Form.DataGridView_Users.Rows(1).Cells(0)
+                   UI.Fire(Form.DataGridView_Users, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))
+                   Assert.Equal("LITRE", Form.txtUMName.Text)
+                   Form.Btn_edit.PerformClick()
+                   Form.txtUName.Text = "LITRE"
+               End Sub)
+        UI.Answers.Enqueue(DialogResult.OK)
+        UI.Run(Sub() Form.Btn_update.PerformClick())
+        Assert.Equal({"4|KG|KILO|kg|1", "5|LITRE|LITRE|l|1"}, Units())
+        Assert.Contains("05,LITRE", TextFile("UNITS.txt"))
+
+        UI.Run(Sub()
+                   Form.DataGridView_Users.CurrentCell = Form.DataGridView_Users.Rows(0).Cells(0)
+                   UI.Fire(Form.DataGridView_Users, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))
+                   Form.Btn_delete.PerformClick()
+                   Assert.Equal(1, Shown(Form.DataGridView_Users).Count)
+               End Sub)
+        Assert.Contains("Data Deleted Successfully", UI.Shown)
+        Assert.Equal({"5|LITRE|LITRE|l|1"}, Units())
+    End Sub
+
+    <Fact>
+    Public Sub SaveCancelledChangesNothing()
+        UI.Run(Sub()
+                   Form.Show()
+                   Form.Btn_Add.PerformClick()
+                   Form.txtUName.Text = "LTR"
+               End Sub)
+        UI.Answers.Enqueue(DialogResult.Cancel)
+        UI.Run(Sub()
+                   Form.Btn_update.PerformClick()
+                   Assert.Equal("", Form.txtUName.Text)
+               End Sub)
+        Assert.Empty(Units())
+    End Sub
+
+    <Fact>
+    Public Sub SendUploadsUnits()
+        UI.Exec("insert into Units values (1,'KG','KILO','kg',1)")
+        UI.Run(Sub()
+                   Form.Show()
+                   Form.cmbPort.Text = "BBP"
+                   Form.ToolStripBtnprint.PerformClick()
+               End Sub)
+        Assert.Equal(TextFile("UNITS.txt"), IO.File.ReadAllText(IO.Path.Combine(UI.Machine, "UNITS.txt")))
+        Assert.Contains("Data Send Successfully", UI.Shown)
+    End Sub
+End Class
