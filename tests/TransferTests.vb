@@ -19,7 +19,7 @@ Public Class TransferTests
 
     <Fact>
     Public Sub BillsAndKotDownloadHeadedFromConfigIni()
-        File.AppendAllText(Path.Combine(UI.AppDir, "Config.ini"), "BILLHEADER=BILL,AMOUNT" & vbNewLine & "KOTHEADER = KOT,TABLE" & vbNewLine)
+        File.AppendAllText(Path.Combine(UI.AppDir, "Config.ini"), " billheader = BILL,AMOUNT" & vbNewLine)
         File.WriteAllText(Path.Combine(UI.Machine, "D.CSV"), "1,100.00" & vbNewLine)
         File.WriteAllText(Path.Combine(UI.Machine, "B.CSV"), "7,T2" & vbNewLine)
         Dim target As String = Path.Combine(UI.AppDir, "Backup", "bills.csv")
@@ -31,7 +31,8 @@ Public Class TransferTests
         Download(Function(f) f.RadioButton1, "BBP")
         Assert.Equal("BILL,AMOUNT" & vbNewLine & "1,100.00" & vbNewLine, File.ReadAllText(target))
         Download(Function(f) f.RadioButton4, "BBP")
-        Assert.Equal("KOT,TABLE" & vbNewLine & "7,T2" & vbNewLine, File.ReadAllText(target))
+        ' With no KOTHEADER in Config.ini the first line is blank.
+        Assert.Equal(vbNewLine & "7,T2" & vbNewLine, File.ReadAllText(target))
         Assert.Equal(2, UI.Shown.Where(Function(m) m = "File Generated Successfully!!!").Count)
     End Sub
 
