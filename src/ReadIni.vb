@@ -16,11 +16,12 @@ Public Class ReadIni
         Dim inSection As Boolean = False
         For Each tLine As String In IO.File.ReadAllLines(mFile)
             tLine = tLine.Trim
+            Dim eq As Integer = tLine.IndexOf("="c)
             If tLine.StartsWith("[") And tLine.EndsWith("]") Then
                 inSection = String.Equals(tLine.Trim("["c, "]"c).Trim, ArgSection.Trim, StringComparison.OrdinalIgnoreCase)
-            ElseIf inSection And tLine.IndexOf("="c) > 0 Then
-                If String.Equals(tLine.Substring(0, tLine.IndexOf("="c)).Trim, ArgKey.Trim, StringComparison.OrdinalIgnoreCase) Then
-                    Return tLine.Substring(tLine.IndexOf("="c) + 1).Trim
+            ElseIf inSection And eq > 0 Then
+                If String.Equals(tLine.Substring(0, eq).Trim, ArgKey.Trim, StringComparison.OrdinalIgnoreCase) Then
+                    Return tLine.Substring(eq + 1).Trim
                 End If
             End If
         Next

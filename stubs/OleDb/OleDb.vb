@@ -55,13 +55,9 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Private Sub Execute(ByVal sql As String, ByVal ParamArray values() As Object)
-            Using c As SqliteCommand = Sqlite.CreateCommand()
-                c.CommandText = sql
-                For Each v As Object In values
-                    c.Parameters.Add(New SqliteParameter With {.Value = v})
-                Next
-                c.ExecuteNonQuery()
-            End Using
+            Dim c As New OleDbCommand(sql, Me)
+            c.Parameters.Values.AddRange(values)
+            c.ExecuteNonQuery()
         End Sub
 
         Private Shared Function Quote(ByVal name As String) As String
