@@ -225,7 +225,7 @@ Partial Class frmMenu
 		'lblUnit
 		'
 		Me.lblUnit.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.lblUnit.Location = New System.Drawing.Point(207, 171)
+		Me.lblUnit.Location = New System.Drawing.Point(207, 190)
 		Me.lblUnit.Name = "lblUnit"
 		Me.lblUnit.Size = New System.Drawing.Size(250, 20)
 		Me.lblUnit.TabIndex = 36
@@ -313,7 +313,7 @@ Partial Class frmMenu
 		'lblBarcode
 		'
 		Me.lblBarcode.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.lblBarcode.Location = New System.Drawing.Point(207, 190)
+		Me.lblBarcode.Location = New System.Drawing.Point(207, 210)
 		Me.lblBarcode.Name = "lblBarcode"
 		Me.lblBarcode.Size = New System.Drawing.Size(250, 20)
 		Me.lblBarcode.TabIndex = 46

@@ -240,9 +240,8 @@ Public Class frmMenu
 
     ''' <summary>
     ''' Each top-level handler shows its own group and hides every other submenu label. Groups share
-    ''' positions: lblBillHead and lblItemMgmt both sit at 207,150, and lblStkMgmt and lblUnit are
-    ''' one pixel apart. A label left visible would overlap the new group, so any new submenu label
-    ''' must be hidden in every handler.
+    ''' positions: lblBillHead and lblItemMgmt both sit at 207,150. A label left visible would
+    ''' overlap the new group, so any new submenu label must be hidden in every handler.
     ''' </summary>
     Private Sub lblBills_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblBills.Click
         lblBillOpConfg.Visible = True

@@ -9,8 +9,16 @@ Public Class MenuTests
         End Get
     End Property
 
+    ''' <summary>
+    ''' The names of the entries shown, after checking that none lies over the middle of another,
+    ''' where a click on it lands.
+    ''' </summary>
     Private Shared Function Entries() As String()
-        Return {Menu.lblBillOpConfg, Menu.lblBillHead, Menu.lblItemMgmt, Menu.lblStkMgmt, Menu.lblUnit, Menu.lblBarcode, Menu.lblChangeUtilityPass, Menu.lblSystemDateTime, Menu.lblCreateLogo, Menu.lblSendLogo}.Where(Function(l) l.Visible).Select(Function(l) l.Name).ToArray()
+        Dim shown = {Menu.lblBillOpConfg, Menu.lblBillHead, Menu.lblItemMgmt, Menu.lblStkMgmt, Menu.lblUnit, Menu.lblBarcode, Menu.lblChangeUtilityPass, Menu.lblSystemDateTime, Menu.lblCreateLogo, Menu.lblSendLogo}.Where(Function(l) l.Visible).ToArray()
+        For Each l In shown
+            Assert.Same(l, l.Parent.GetChildAtPoint(New Point(l.Left + l.Width \ 2, l.Top + l.Height \ 2), GetChildAtPointSkip.Invisible))
+        Next
+        Return shown.Select(Function(l) l.Name).ToArray()
     End Function
 
     <Fact>
