@@ -28,12 +28,17 @@ Public Class ExcelTests
         Dim rows = Sheet("PRODUCT")
         Assert.Equal({"ItemCode", "Itemname", "Uname", "ItemUnit", "SGST", "CGST", "Discount", "Rate1", "rate2", "rate3", "Flag", "Stock", "HSNCode", "barcode"}, rows(0).Keys)
         Assert.Equal({"RICE", "SALT"}, rows.Select(Function(r) r("Itemname").ToString))
+        For Each number In {"ItemCode", "ItemUnit", "SGST", "CGST", "Discount", "Rate1", "rate2", "rate3", "Stock"}
+            Assert.IsType(Of Double)(rows(0)(number))
+        Next
+        Dim exported As Byte() = File.ReadAllBytes(Workbook)
 
         UI.Exec("delete from ItemManagement where ItemCode=2")
         UI.Exec("insert into ItemManagement(ItemCode,ItemName) values (7,'OLD')")
         UI.Answers.Enqueue(Workbook)
         UI.Run(Sub() Forms.ItemManagement.Import.PerformClick())
         Assert.Contains("Import Data Successfully!!!", UI.Shown)
+        Assert.Equal(exported, File.ReadAllBytes(Workbook))
         Dim items = UI.Query("select ItemCode,ItemName,Rate1,Barcode from ItemManagement order by ItemCode").Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray))
         Assert.Equal({"1|RICE|12.5|8901", "2|SALT|5|8902"}, items)
         UI.Run(Sub() Assert.Equal(2, Shown(Forms.ItemManagement.DataGridView1).Count))
@@ -49,6 +54,7 @@ Public Class ExcelTests
                End Sub)
         Assert.Equal({"UNIT"}, MiniExcel.GetSheetNames(Workbook))
         Assert.Equal({"KG", "PCS"}, Sheet("UNIT").Select(Function(r) r("UName").ToString))
+        Assert.Equal({1.0, 2.0}, Sheet("UNIT").Select(Function(r) r("UCode")))
 
         UI.Exec("delete from Units")
         UI.Exec("insert into Units values (9,'BOX','BOX','bx',0)")

@@ -1,6 +1,7 @@
 ' Reads and writes an .xlsx workbook as a list of sheets, for the Excel stand-in and the ACE
 ' provider of the OleDb stand-in, handing on to MiniExcel. Each sheet is a DataTable named after
-' it whose first row names its columns; an empty sheet has no columns.
+' it whose first row names its columns; an empty sheet has no columns. Each cell keeps its value as
+' the file holds it, a number as a number.
 Imports MiniExcelLibs
 
 Namespace Global.Microsoft.Office.Interop.Excel
@@ -14,7 +15,7 @@ Namespace Global.Microsoft.Office.Interop.Excel
                 For Each row As IDictionary(Of String, Object) In MiniExcel.Query(file, useHeaderRow:=False, sheetName:=name)
                     If sheet.Columns.Count = 0 Then
                         For Each cell As Object In row.Values
-                            sheet.Columns.Add(If(cell, "").ToString)
+                            sheet.Columns.Add(If(cell, "").ToString, GetType(Object))
                         Next
                     Else
                         sheet.Rows.Add(row.Values.ToArray)

@@ -1,7 +1,8 @@
 ' Stand-in for System.Data.OleDb, whose Mono version throws "OleDb is not implemented". It holds
 ' only the members that the program calls. The Jet provider (an .MDB) hands on to an SQLite file
 ' through Mono.Data.Sqlite; the ACE provider (an .xlsx, "Excel 12.0") reads the workbook into an
-' in-memory SQLite database and writes it back when the connection closes.
+' in-memory SQLite database and, when a statement has changed it, writes it back as the connection
+' closes.
 Imports System.Text.RegularExpressions
 Imports Mono.Data.Sqlite
 
@@ -15,6 +16,8 @@ Namespace Global.System.Data.OleDb
         ' The workbook of an ACE connection, and its sheets in order; Nothing for Jet.
         Private mWorkbook As String
         Private mSheets As List(Of String)
+        ' Whether a statement has changed the data since Open.
+        Friend Changed As Boolean
 
         Public ReadOnly Property State As ConnectionState
             Get
@@ -46,6 +49,7 @@ Namespace Global.System.Data.OleDb
                         If sheet.Columns.Count > 0 Then AddTable(sheet)
                     Next
                 End If
+                Changed = False
             Else
                 ' The WAL journal lets a reader left open on one connection stand beside a write on
                 ' another, as with Jet.
@@ -86,7 +90,7 @@ Namespace Global.System.Data.OleDb
 
         Public Sub Close()
             If Sqlite Is Nothing Then Exit Sub
-            If mWorkbook IsNot Nothing Then SaveWorkbook()
+            If mWorkbook IsNot Nothing AndAlso Changed Then SaveWorkbook()
             Sqlite.Close()
             Sqlite = Nothing
             mWorkbook = Nothing
@@ -167,7 +171,8 @@ Namespace Global.System.Data.OleDb
 
         Public Function ExecuteNonQuery() As Integer
             Using c As SqliteCommand = Prepare()
-                Return c.ExecuteNonQuery()
+                ExecuteNonQuery = c.ExecuteNonQuery()
+                Connection.Changed = True
             End Using
         End Function
 
