@@ -40,6 +40,8 @@ Public Class BillingOpenConfiguration
             tval = "01@" & vbCrLf
         End If
         tstr = tstr & "01,BILL NUMBER         ," & tval
+        ' With no rounding or discount chosen, "00" (none) is written, not the code before it.
+        tval = "00@" & vbCrLf
         If RbNoRoundOff.Checked = True Then
             tval = "00@" & vbCrLf
         ElseIf RBOFF25.Checked = True Then
@@ -50,6 +52,7 @@ Public Class BillingOpenConfiguration
             tval = "03@" & vbCrLf
         End If
         tstr = tstr & "02,ROUND BILL AMOUNT   ," & tval
+        tval = "00@" & vbCrLf
         If RbNoDisc.Checked = True Then
             tval = "00@" & vbCrLf
         ElseIf RbItemWiseDiscPer.Checked = True Then
@@ -95,7 +98,8 @@ Public Class BillingOpenConfiguration
         tstr = tstr & tval
 
         ' The rounding codes here are not the ones in BILLCONF.csv. None is 0, 0.50 is 1 and 1 is
-        ' 2.
+        ' 2; any other choice, or none, sends 0.
+        tval = "0"
         If RbNoRoundOff.Checked = True Then
             tval = "0"
         ElseIf RBOFF50.Checked = True Then
@@ -104,6 +108,7 @@ Public Class BillingOpenConfiguration
             tval = "2"
         End If
         tstr = tstr & "," & tval
+        tval = "0"
         If RbNoDisc.Checked = True Then
             tval = "0"
         ElseIf RbItemWiseDiscPer.Checked = True Then

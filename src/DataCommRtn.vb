@@ -6,6 +6,8 @@ Namespace Global.ComApplication
     ''' </summary>
     Public Class DataCommRtn
         Private mCnn As New OleDb.OleDbConnection
+        ' The transaction that BeginTrans opened; Nothing when none is pending.
+        Private mTrans As OleDb.OleDbTransaction
 
         Private Function Cnn() As OleDb.OleDbConnection
             If mCnn.State <> ConnectionState.Open Then
@@ -20,21 +22,52 @@ Namespace Global.ComApplication
         ''' Hands back an open reader on the rows of ArgSql; the caller closes it.
         ''' </summary>
         Public Sub DataLoader(ByVal ArgSql As String, ByRef ArgReader As OleDb.OleDbDataReader)
-            ArgReader = New OleDb.OleDbCommand(ArgSql, Cnn()).ExecuteReader()
+            ArgReader = New OleDb.OleDbCommand(ArgSql, Cnn()) With {.Transaction = mTrans}.ExecuteReader()
         End Sub
 
-        Public Function RtnDataTable(ByVal ArgSql As String) As DataTable
+        ''' <summary>
+        ''' The rows of ArgSql, whose "?" markers take ArgValues in order.
+        ''' </summary>
+        Public Function RtnDataTable(ByVal ArgSql As String, ByVal ParamArray ArgValues() As Object) As DataTable
             Dim dt As New DataTable
-            Using da As New OleDb.OleDbDataAdapter(ArgSql, Cnn())
-                da.Fill(dt)
+            Using cmd As New OleDb.OleDbCommand(ArgSql, Cnn()) With {.Transaction = mTrans}
+                For Each value As Object In ArgValues
+                    cmd.Parameters.AddWithValue("?", value)
+                Next
+                Using da As New OleDb.OleDbDataAdapter(cmd)
+                    da.Fill(dt)
+                End Using
             End Using
             Return dt
         End Function
 
         Public Sub ExecNoQry(ByVal ArgSql As String)
-            Using cmd As New OleDb.OleDbCommand(ArgSql, Cnn())
+            Using cmd As New OleDb.OleDbCommand(ArgSql, Cnn()) With {.Transaction = mTrans}
                 cmd.ExecuteNonQuery()
             End Using
+        End Sub
+
+        ''' <summary>
+        ''' What runs from here to CommitTrans stands or falls together: RollbackTrans undoes it.
+        ''' </summary>
+        Public Sub BeginTrans()
+            mTrans = Cnn().BeginTransaction()
+        End Sub
+
+        ''' <summary>
+        ''' Keeps what ran since BeginTrans; with none pending, does nothing.
+        ''' </summary>
+        Public Sub CommitTrans()
+            If mTrans IsNot Nothing Then mTrans.Commit()
+            mTrans = Nothing
+        End Sub
+
+        ''' <summary>
+        ''' Undoes what ran since BeginTrans; with none pending, does nothing.
+        ''' </summary>
+        Public Sub RollbackTrans()
+            If mTrans IsNot Nothing Then mTrans.Rollback()
+            mTrans = Nothing
         End Sub
 
         ''' <summary>

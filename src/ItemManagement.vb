@@ -251,27 +251,29 @@ L0:
             Exit Sub
         End If
 
+        If Len(TxtItemName.Text) < 1 Then
+            MsgBox("Please enter Item name!", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Error!")
+            TxtItemName.Focus()
+            Exit Sub
+        End If
+
         ' In add mode the code is taken again at save time, so it reflects the maximum at that
         ' moment, not when Add was pressed.
         If procflag = "A" Then
             TxtItemCode.Text = tDataRtn.GetMaxNo("ItemCode", "ItemManagement", "")
         Else
-            ' Edit is delete then re-insert. The code and name checks below run after this delete,
-            ' so leaving there keeps the row deleted.
+            ' Edit is delete then re-insert, in one transaction, so a failed insert leaves the row
+            ' as it was.
+            tDataRtn.BeginTrans()
             tDataRtn.ExecNoQry("delete from ItemManagement where ItemCode=" & Val(TxtItemCode.Text))
             DataGridView1.DataSource = tDataRtn.RtnDataTable("select ItemCode,ItemName,UName,ItemUnit,Rate1,Rate2,Rate3,SGST,Discount,CGST,Flag,Stock,HSNCode,barcode From  ItemManagement order by ItemCode")
             DataGridView1.RowHeadersVisible = False
         End If
         If procflag <> "D" Then
             If Val(TxtItemCode.Text) = 0 Then
+                tDataRtn.RollbackTrans()
                 MsgBox("Please enter Item Code!", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Error!")
                 TxtItemCode.Focus()
-                Exit Sub
-            End If
-
-            If Len(TxtItemName.Text) < 1 Then
-                MsgBox("Please enter Item name!", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Error!")
-                TxtItemName.Focus()
                 Exit Sub
             End If
 
@@ -280,6 +282,7 @@ L0:
             ' text becomes 0. Single quotes are doubled to keep names with apostrophes inside the
             ' SQL literal.
             tDataRtn.ExecNoQry("insert into ItemManagement(ItemCode,ItemName,ItemUnit,SGST,CGST,Discount,Rate1,Rate2,Rate3,Uname,Flag,Stock,HSNCode,Barcode) values (" & Val(TxtItemCode.Text) & ",'" & Trim(TxtItemName.Text).ToUpper.Replace("'", "''") & "'," & CmbItemUnit.SelectedIndex + 1 & "," & Val(TxtSGST.Text) & "," & Val(TxtCGST.Text) & "," & Val(TxtDiscount.Text) & "," & Val(TxtRate1.Text) & "," & Val(TxtRate2.Text) & "," & Val(TxtRate3.Text) & ",'" & txtUnicode.Text.Trim.Replace("'", "''") & "','" & IIf(CheckBox1.Checked = True, "1", "0") & "', " & Val(txtStk.Text) & ",'" & Trim(TxtHSNCode.Text).Replace("'", "''") & "','" & Trim(TxtBarcode.Text).Replace("'", "''") & "')")
+            tDataRtn.CommitTrans()
             DataGridView1.DataSource = tDataRtn.RtnDataTable("select ItemCode,ItemName,UName,ItemUnit,Rate1,Rate2,Rate3,SGST,Discount,CGST,Flag,Stock,HSNCode,Barcode From  ItemManagement order by ItemCode")
             lblTotQty.Text = "Total Items:" & tDataRtn.RtnValue("tqty", "Select count(ItemCode) as tqty from ItemManagement")
             DataGridView1.RowHeadersVisible = False
@@ -289,6 +292,7 @@ L0:
         tCntrFormat.ClearText(GroupBox1.Controls)
         Exit Sub
 L0:
+        tDataRtn.RollbackTrans()
         MsgBox(Err.Description, MsgBoxStyle.OkOnly, "Error!")
     End Sub
 
@@ -319,16 +323,15 @@ L0:
                 End If
             End With
         Else
-            ' Only the first dot in the path is used. For "a.xlsx" xdot is 3 and Mid returns
+            ' Only the last dot in the trimmed path is used. For "a.xlsx" xdot is 3 and Mid returns
             ' "XLSX". Any other extension goes through the text routine.
-            Dim xdot As Int32 = InStr(gPenDrive, ".") + 1
+            Dim xdot As Int32 = InStrRev(gPenDrive.Trim, ".") + 1
             If UCase(Mid(gPenDrive.Trim, xdot, 4)) <> "XLS" And UCase(Mid(gPenDrive.Trim, xdot, 4)) <> "XLSX" Then
-                ImportFromText(gPenDrive)
-                MsgBox("Import Data Successfully!!!", MsgBoxStyle.OkOnly, "")
+                If ImportFromText(gPenDrive) = True Then MsgBox("Import Data Successfully!!!", MsgBoxStyle.OkOnly, "")
             Else
-                ImportFromExcel(gPenDrive)
-                MsgBox("Import Data Successfully!!!", MsgBoxStyle.OkOnly, "")
+                If ImportFromExcel(gPenDrive) = True Then MsgBox("Import Data Successfully!!!", MsgBoxStyle.OkOnly, "")
             End If
+            DataGridView1.DataSource = tDataRtn.RtnDataTable("select ItemCode,ItemName,UName,ItemUnit,Rate1,Rate2,Rate3,SGST,Discount,CGST,Flag,Stock,HSNCode,Barcode From  ItemManagement order by ItemCode")
         End If
 
     End Sub
@@ -346,13 +349,11 @@ L0:
                 End If
             End If
         Else
-            Dim xdot As Int32 = InStr(gPenDrive, ".") + 1
+            Dim xdot As Int32 = InStrRev(gPenDrive.Trim, ".") + 1
             If UCase(Mid(gPenDrive.Trim, xdot, 4)) <> "XLS" And UCase(Mid(gPenDrive.Trim, xdot, 4)) <> "XLSX" Then
-                ExpTextFile(gPenDrive)
-                MsgBox("Export Data Successfully!!!", MsgBoxStyle.OkOnly, "")
+                If ExpTextFile(gPenDrive) = True Then MsgBox("Export Data Successfully!!!", MsgBoxStyle.OkOnly, "")
             Else
-                ExpProduct(gPenDrive)
-                MsgBox("Export Data Successfully!!!", MsgBoxStyle.OkOnly, "")
+                If ExpProduct(gPenDrive) = True Then MsgBox("Export Data Successfully!!!", MsgBoxStyle.OkOnly, "")
             End If
         End If
 

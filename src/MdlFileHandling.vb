@@ -290,8 +290,13 @@ L0:
         Dim cn As OleDb.OleDbConnection
         Dim cmd As OleDb.OleDbCommand
         Dim objdata As OleDb.OleDbDataReader = Nothing
-        Dim xlApp As New Excel.Application
+        Dim xlApp As Excel.Application = Nothing
         Dim misValue As Object = System.Reflection.Missing.Value
+        ' Without Excel the constructor throws, and xlApp stays Nothing.
+        Try
+            xlApp = New Excel.Application
+        Catch ex As Exception
+        End Try
         If xlApp Is Nothing Then
             MessageBox.Show("Excel is not properly installed!!")
             Return 0
@@ -324,6 +329,7 @@ L0:
                 cmd.CommandText = " Insert Into [PRODUCT](ItemCode ,Itemname ,Uname ,ItemUnit ,SGST ,CGST ,Discount ,Rate1 ,rate2 ,rate3,flag ,Stock,HSNCode,Barcode)   values(" + objdata.Item("ItemCode").ToString + ",'" + objdata.Item("ItemName").ToString.Replace("'", "''") + "','" + objdata.Item("UName").ToString.Replace("'", "''") + "'," + objdata.Item("ItemUnit").ToString + "," + objdata.Item("SGST").ToString + "," + objdata.Item("CGST").ToString + "," + objdata.Item("discount").ToString + "," + objdata.Item("Rate1").ToString + "," + objdata.Item("Rate2").ToString + "," + objdata.Item("Rate3").ToString + ",'" + objdata.Item("flag").ToString.Replace("'", "''") + "'," + objdata.Item("Stock").ToString + ",'" + objdata.Item("HSNCode").ToString.Replace("'", "''") + "','" + objdata.Item("Barcode").ToString.Replace("'", "''") + "')"
                 cmd.ExecuteNonQuery()
             End While
+            objdata.Close()
             cn.Close()
             xlApp = New Excel.Application
             ' Opened with ReadOnly False so Save can store the sheet deletions.
@@ -343,15 +349,17 @@ L0:
             xlWorkBook.Close()
             xlApp.Quit()
             releaseObject(xlApp)
+            ExpProduct = 1
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            xlApp.Quit()
             releaseObject(xlApp)
             ExpProduct = 0
             ExpProduct = 0
         Finally
+            If cn IsNot Nothing Then cn.Close()
             cn = Nothing
             cmd = Nothing
-            ExpProduct = 1
         End Try
     End Function
     ''' <summary>
@@ -363,8 +371,13 @@ L0:
         Dim cn As OleDb.OleDbConnection
         Dim cmd As OleDb.OleDbCommand
         Dim objdata As OleDb.OleDbDataReader = Nothing
-        Dim xlApp As New Excel.Application
+        Dim xlApp As Excel.Application = Nothing
         Dim misValue As Object = System.Reflection.Missing.Value
+        ' Without Excel the constructor throws, and xlApp stays Nothing.
+        Try
+            xlApp = New Excel.Application
+        Catch ex As Exception
+        End Try
         If xlApp Is Nothing Then
             MessageBox.Show("Excel is not properly installed!!")
             Return 0
@@ -393,6 +406,7 @@ L0:
                 cmd.CommandText = " Insert Into  [UNIT](UCode ,UName ,UmName,USymbol ,UFrac)   values(" & objdata.Item("UCode").ToString & ",'" & objdata.Item("UName").ToString.Replace("'", "''") & "','" & objdata.Item("UmName").ToString.Replace("'", "''") & "','" & objdata.Item("USymbol").ToString.Replace("'", "''") & "'," & objdata.Item("UFrac").ToString & ");"
                 cmd.ExecuteNonQuery()
             End While
+            objdata.Close()
             cn.Close()
             xlApp = New Excel.Application
             xlWorkBook = xlApp.Workbooks.Open(ExcelFile, 0, False, 5, "", "", False, Excel.XlPlatform.xlWindows, "", True, False, 0, True, False, False)
@@ -409,15 +423,17 @@ L0:
             xlWorkBook.Close()
             xlApp.Quit()
             releaseObject(xlApp)
+            ExpUnit = 1
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            xlApp.Quit()
             releaseObject(xlApp)
             ExpUnit = 0
             ExpUnit = 0
         Finally
+            If cn IsNot Nothing Then cn.Close()
             cn = Nothing
             cmd = Nothing
-            ExpUnit = 1
         End Try
     End Function
 
@@ -522,10 +538,10 @@ L0:
             ' Deleted first because AppendAllText would otherwise add to the old file.
             If File.Exists(gPenDrive) Then File.Delete(gPenDrive)
             File.AppendAllText(gPenDrive, varData)
+            ExpTextFile = True
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-            ExpTextFile = True
         End Try
     End Function
 
@@ -543,10 +559,10 @@ L0:
             objData.Close()
             If File.Exists(TextFile) Then File.Delete(TextFile)
             File.AppendAllText(TextFile, varData)
+            ExpUnit_TextFile = True
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-            ExpUnit_TextFile = True
         End Try
     End Function
 
@@ -584,6 +600,7 @@ L0:
             MessageBox.Show(ex.Message)
             ImportFromText = False
         Finally
+            If mRead IsNot Nothing Then mRead.Close()
         End Try
     End Function
 
@@ -616,6 +633,7 @@ L0:
             MessageBox.Show(ex.Message)
             ImportUnitText = False
         Finally
+            If mRead IsNot Nothing Then mRead.Close()
         End Try
     End Function
     ''' <summary>

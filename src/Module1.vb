@@ -12,7 +12,7 @@ Module Module1
         Return SystemName
     End Function
 
-    Public Sub KeyCheck(ByVal KeyAscii As Integer)
+    Public Sub KeyCheck(ByRef KeyAscii As Integer)
 
         If (KeyAscii > 111 And KeyAscii < &H7D) Then
         Else

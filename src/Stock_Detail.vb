@@ -20,8 +20,8 @@ Public Class Stock_Detail
             Exit Sub
         End If
         ' Rebinding replaces whatever the grid showed before with the ItemCode and ItemName
-        ' columns.
-        DataGridView1.DataSource = tDataRtn.RtnDataTable("select ItemCode,ItemName from ItemManagement")
+        ' columns of the items whose name holds the typed text.
+        DataGridView1.DataSource = tDataRtn.RtnDataTable("select ItemCode,ItemName from ItemManagement where ItemName like ?", "%" & TxtSearchItemName.Text.Trim & "%")
     End Sub
 
     Private Sub Stock_Detail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

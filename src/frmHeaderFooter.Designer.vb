@@ -438,6 +438,7 @@ Partial Class frmHeaderFooter
         '
         Me.txtHeader7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtHeader7.Location = New System.Drawing.Point(41, 239)
+        Me.txtHeader7.MaxLength = 32
         Me.txtHeader7.Multiline = True
         Me.txtHeader7.Name = "txtHeader7"
         Me.txtHeader7.Size = New System.Drawing.Size(422, 32)

@@ -37,9 +37,9 @@ Public Class frmMenu
     Const DBT_DEVTYP_VOLUME As Integer = &H2       ' logical volume
 
     ''' <summary>
-    ''' Returns a letter only when exactly one bit is set; for example, mask 8 = 2^3 gives "D". A
-    ''' mask with several bits or none matches nothing, so the function returns Chr(0) and the path
-    ''' begins with that character.
+    ''' Returns the letter of the lowest bit set; for example, mask 8 = 2^3 gives "D", and a mask
+    ''' with several volumes gives the first. A mask of none matches nothing, so the function
+    ''' returns Chr(0) and the path begins with that character.
     ''' </summary>
     Private Function GetDriveLetterFromMask(ByRef Unit As Integer) As Char
         Dim i As Integer
@@ -47,7 +47,7 @@ Public Class frmMenu
         For i = 0 To 25 ' bit 0 is drive unit "A:" 
             ' unit > 1 if more than 1 drive inserted
 
-            If Unit = 2 ^ i Then
+            If (Unit And (1 << i)) <> 0 Then
                 Return Chr(65 + i) ' for example, 65 is ASC code for "A"
             End If
         Next
@@ -314,7 +314,9 @@ Public Class frmMenu
         lblSystemDateTime.Visible = False
         lblCreateLogo.Visible = False
         lblSendLogo.Visible = False
-        Update_Firmware.Show(Me)
+        If Update_Firmware.Visible = False Then
+            Update_Firmware.Show(Me)
+        End If
     End Sub
 
     Private Sub lblFastConfig_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblFastConfig.Click
@@ -328,7 +330,9 @@ Public Class frmMenu
         lblSystemDateTime.Visible = False
         lblCreateLogo.Visible = False
         lblSendLogo.Visible = False
-        frmCommunication.Show(Me)
+        If frmCommunication.Visible = False Then
+            frmCommunication.Show(Me)
+        End If
     End Sub
 
     ''' <summary>
@@ -340,6 +344,7 @@ Public Class frmMenu
         Process = New System.Diagnostics.Process
         Process.StartInfo = New System.Diagnostics.ProcessStartInfo(My.Application.Info.DirectoryPath & "\bmp_converter.exe")
         Process.Start()
+        Process.Dispose()
 
     End Sub
 

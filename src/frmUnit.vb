@@ -213,6 +213,8 @@ Errhand:
 
     Private Sub DataGridView_Users_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DataGridView_Users.MouseDoubleClick
 
+        ' An empty list has no current row, and nothing to load.
+        If DataGridView_Users.CurrentRow Is Nothing Then Exit Sub
         Panel1.Enabled = False
         ' Setting txtUCode.Text fires its TextChanged handler, which loads the other fields from
         ' the database. Clearing procflag makes a later save replace this row instead of taking a
@@ -271,7 +273,11 @@ Errhand:
 
             Dim dr As OleDbDataReader = sqlstr.ExecuteReader()
 
-            ' When no row matches, the fields keep their previous values.
+            ' The fields are emptied first, so when no row matches they show no other unit's data.
+            txtUName.Text = ""
+            txtUMName.Text = ""
+            txtUSymbol.Text = ""
+            CheckBox1.Checked = False
             While dr.Read
 
 
@@ -436,7 +442,9 @@ Errhand:
 
         Else
             ' Any other procflag means an edit: the row with this code is deleted and then
-            ' inserted again with the current field values, so the edit keeps the same UCode.
+            ' inserted again with the current field values, so the edit keeps the same UCode. The
+            ' two stand together in one transaction, so a failed insert leaves the row as it was.
+            tDataRtn.BeginTrans()
             tDataRtn.ExecNoQry("delete from Units where UCode=" & Val(txtUCode.Text))
             DataGridView_Users.DataSource = tDataRtn.RtnDataTable("select UCode,UName,UmName,USymbol,UFrac From  Units order by UCode")
             DataGridView_Users.RowHeadersVisible = False
@@ -446,6 +454,7 @@ Errhand:
         If procflag <> "D" Then
 
             If Len(txtUCode.Text.Trim()) < 1 Then
+                tDataRtn.RollbackTrans()
                 MsgBox("Please enter Unit Details!", MsgBoxStyle.Critical, "Error!")
                 txtUCode.Focus()
                 Exit Sub
@@ -454,6 +463,7 @@ Errhand:
             ' Single quotes are doubled so names containing an apostrophe stay inside their SQL
             ' string literals.
             tDataRtn.ExecNoQry("insert into Units(UCode,UName,UmName,USymbol,UFrac) values(" & Val(txtUCode.Text) & ",'" & Trim(txtUName.Text).Replace("'", "''") & "','" & Trim(txtUMName.Text).Replace("'", "''") & "','" & Trim(txtUSymbol.Text).Replace("'", "''") & "'," & IIf(CheckBox1.Checked = True, 1, 0) & "   )")
+            tDataRtn.CommitTrans()
             DataGridView_Users.DataSource = tDataRtn.RtnDataTable("select UCode,UName,UmName,USymbol,UFrac From  Units order by UCode")
             DataGridView_Users.RowHeadersVisible = False
         End If
@@ -464,6 +474,7 @@ Errhand:
 
         Exit Sub
 Errhand:
+        tDataRtn.RollbackTrans()
         MsgBox(Err.Description, , "Error!")
 
     End Sub
@@ -488,16 +499,14 @@ Errhand:
             ' The first three characters of gPenDrive form the drive root. For example, with
             ' gPenDrive "E:\DATA" and gImpExpUnitFile "UNIT.XLS", the path becomes "E:\UNIT.XLS".
             Dim TargetFilePath As String = Mid(gPenDrive, 1, 3) & gImpExpUnitFile
-            ' DotLoc points just past the first dot anywhere in the path. For "E:\UNIT.XLS" the
-            ' dot is at 8, so DotLoc is 9 and Mid returns "XLS". Any other extension is treated as
-            ' a text file.
-            Dim DotLoc As Integer = InStr(TargetFilePath, ".") + 1
+            ' DotLoc points just past the last dot in the trimmed path. For "E:\UNIT.XLS" the dot
+            ' is at 8, so DotLoc is 9 and Mid returns "XLS". Any other extension is treated as a
+            ' text file.
+            Dim DotLoc As Integer = InStrRev(TargetFilePath.Trim, ".") + 1
             If (UCase(Mid(TargetFilePath.Trim, DotLoc, 4)) <> "XLS") And (UCase(Mid(TargetFilePath.Trim, DotLoc, 4)) <> "XLSX") Then
-                ImportUnitText(TargetFilePath.Trim)
-                MsgBox("Import Data Successfully!!!", , "")
+                If ImportUnitText(TargetFilePath.Trim) = True Then MsgBox("Import Data Successfully!!!", , "")
             Else
-                ImportFromExcel_UNIT(TargetFilePath.Trim)
-                MsgBox("Import Data Successfully!!!", , "")
+                If ImportFromExcel_UNIT(TargetFilePath.Trim) = True Then MsgBox("Import Data Successfully!!!", , "")
             End If
         End If
 
@@ -519,13 +528,11 @@ Errhand:
             End With
         Else
             Dim TargetFilePath As String = Mid(gPenDrive, 1, 3) & gImpExpUnitFile
-            Dim DotLoc As Integer = InStr(TargetFilePath, ".") + 1
+            Dim DotLoc As Integer = InStrRev(TargetFilePath.Trim, ".") + 1
             If (UCase(Mid(TargetFilePath.Trim, DotLoc, 4)) <> "XLS") And (UCase(Mid(TargetFilePath.Trim, DotLoc, 4)) <> "XLSX") Then
-                ExpUnit_TextFile(TargetFilePath.Trim)
-                MsgBox("Export Data Successfully!!!", , "")
+                If ExpUnit_TextFile(TargetFilePath.Trim) = True Then MsgBox("Export Data Successfully!!!", , "")
             Else
-                ExpUnit(TargetFilePath.Trim)
-                MsgBox("Export Data Successfully!!!", , "")
+                If ExpUnit(TargetFilePath.Trim) = True Then MsgBox("Export Data Successfully!!!", , "")
             End If
         End If
 

@@ -162,9 +162,10 @@ ErrHnd:
     End Sub
 
     Public Sub fillGrid()
-        DataGridView_Users.DataSource = tDataRtn.RtnDataTable("select usercode,ccode,username,paswrd,FLAG From  agent order by usercode")
+        DataGridView_Users.DataSource = tDataRtn.RtnDataTable("select usercode,ccode,username,FLAG From  agent order by usercode")
     End Sub
     Private Sub DataGridView_Users_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DataGridView_Users.MouseDoubleClick
+        If DataGridView_Users.CurrentRow Is Nothing Then Exit Sub
         Panel1.Enabled = False
         Txtbox_usrcode.Text = DataGridView_Users.CurrentRow.Cells(0).Value
         Txtbox_usrnm.Text = DataGridView_Users.CurrentRow.Cells(2).Value
@@ -208,6 +209,8 @@ ErrHnd:
             Connectionstring = Open_DB_Connection()
             cmd = New OleDb.OleDbCommand("select * from agent where usercode=" & user_code, cn)
             dtReader = cmd.ExecuteReader
+            txtAgentID.Text = ""
+            txtbox_repass.Text = ""
             While dtReader.Read()
                 user_id = dtReader.Item("username").ToString()
                 pass = dtReader.Item("paswrd").ToString()
@@ -335,10 +338,12 @@ ErrHnd:
         If procflag = "A" Then
             Txtbox_usrcode.Text = tDataRtn.GetMaxNo("usercode", "agent", "")
         Else
+            tDataRtn.BeginTrans()
             tDataRtn.ExecNoQry("delete from agent where usercode=" & Val(Txtbox_usrcode.Text))
         End If
         If procflag <> "D" Then
             If Len(Txtbox_usrcode.Text) < 1 Then
+                tDataRtn.RollbackTrans()
                 MsgBox("Please enter User Code!", MsgBoxStyle.Critical, "Error!")
                 Txtbox_usrcode.Focus()
                 Exit Sub
@@ -346,9 +351,10 @@ ErrHnd:
             tDataRtn.ExecNoQry("insert into agent(usercode,ccode,username,paswrd,FLAG ) values " & _
                                   "(" & Val(Txtbox_usrcode.Text) & _
                                   ",'" & Replace(Trim(txtAgentID.Text), "'", "''") & "','" & Replace(Trim(Txtbox_usrnm.Text), "'", "''") & _
-                                  "' ,'" & Val(Txtbox_pass.Text) & _
+                                  "' ,'" & Replace(Trim(Txtbox_pass.Text), "'", "''") & _
                                   "' ,'" & Val(txtbox_repass.Text) & "' )")
-            DataGridView_Users.DataSource = tDataRtn.RtnDataTable("select usercode,ccode,username,paswrd,FLAG From  agent order by usercode")
+            tDataRtn.CommitTrans()
+            DataGridView_Users.DataSource = tDataRtn.RtnDataTable("select usercode,ccode,username,FLAG From  agent order by usercode")
             DataGridView_Users.RowHeadersVisible = False
 
         End If
@@ -356,6 +362,7 @@ ErrHnd:
         tCntrFormat.ClearText(Panel1.Controls)
         Exit Sub
 ErrHnd:
+        tDataRtn.RollbackTrans()
         MsgBox(Err.Description, MsgBoxStyle.OkOnly, "Error!")
 
     End Sub

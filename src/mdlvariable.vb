@@ -29,7 +29,7 @@ Module mdlvariable
     Public gBaudRate As String
 
   
-    Public Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Long)
+    Public Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Integer)
 
     Public Sub ReadIniFile()
         Dim IniFile As ReadIni

@@ -34,12 +34,15 @@ Public Class BillTests
     End Sub
 
     <Fact>
-    Public Sub NoPortChosenSendsNothing()
+    Public Sub NothingChosenSavesNoRoundingNorDiscountAndSendsNothing()
         UI.Run(Sub()
                    Forms.BillingOpenConfiguration.Show()
+                   Forms.BillingOpenConfiguration.OptDailyReset.Checked = True
                    Forms.BillingOpenConfiguration.SaveToolStripButton.PerformClick()
                    Forms.BillingOpenConfiguration.PrintToolStripButton.PerformClick()
                End Sub)
+        Assert.StartsWith("$T1,0,0,0,", TextFile("CONFIG.txt"))
+        Assert.Contains("02,ROUND BILL AMOUNT   ,00@" & vbCrLf & "03,DISCOUNT TYPE       ,00@", TextFile("BILLCONF.csv"))
         Assert.Empty(IO.Directory.GetFiles(UI.Machine))
         Assert.Empty(UI.Shown)
     End Sub

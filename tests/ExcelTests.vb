@@ -64,4 +64,18 @@ Public Class ExcelTests
         ' UmName comes back held to 15 bytes, as RetStrin fits it.
         Assert.Equal({"1|KG|KILO           |kg|1", "2|PCS|PIECE          |pc|0"}, units)
     End Sub
+
+    <Fact>
+    Public Sub AnExportThatFailsIsNotReportedAsDone()
+        UI.Exec("drop table ItemManagement")
+        UI.Exec("drop table Units")
+        UI.Answers.Enqueue(Workbook)
+        UI.Answers.Enqueue(Path.ChangeExtension(Workbook, ".units.xlsx"))
+        UI.Run(Sub()
+                   Forms.ItemManagement.Export.PerformClick()
+                   Forms.frmUnit.Export.PerformClick()
+               End Sub)
+        Assert.Equal(2, UI.Shown.Where(Function(m) m.Contains("no such table")).Count)
+        Assert.DoesNotContain("Export Data Successfully!!!", UI.Shown)
+    End Sub
 End Class

@@ -56,6 +56,28 @@ Public Class ItemTests
     End Sub
 
     <Fact>
+    Public Sub AnEditThatCannotBeStoredKeepsTheItem()
+        UI.Run(Sub() Form.Show())
+        AddItem("rice", 1)
+        UI.Run(Sub()
+                   UI.Fire(Form.DataGridView1, "OnDoubleClick", EventArgs.Empty)
+                   Form.BtnEdit.PerformClick()
+                   Form.TxtItemName.Text = ""
+               End Sub)
+        UI.Answers.Enqueue(DialogResult.OK)
+        UI.Run(Sub() Form.btnSave.PerformClick())
+        Assert.Contains("Please enter Item name!", UI.Shown)
+        Assert.Equal({"RICE"}, UI.Query("select ItemName from ItemManagement").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+
+        UI.Exec("create trigger refused before insert on ItemManagement begin select raise(abort, 'The table refuses the row.'); end")
+        UI.Run(Sub() Form.TxtItemName.Text = "basmati")
+        UI.Answers.Enqueue(DialogResult.OK)
+        UI.Run(Sub() Form.btnSave.PerformClick())
+        Assert.Contains(UI.Shown, Function(m) m.Contains("The table refuses the row."))
+        Assert.Equal({"RICE"}, UI.Query("select ItemName from ItemManagement").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+    End Sub
+
+    <Fact>
     Public Sub SearchFiltersByNameAndRefreshShowsAll()
         UI.Run(Sub() Form.Show())
         AddItem("rice", 0)
@@ -96,13 +118,13 @@ Public Class ItemTests
 
     <Fact>
     Public Sub StockSearchListsItemCodesAndNames()
-        UI.Exec("insert into ItemManagement(ItemCode,ItemName) values (1,'RICE')")
+        UI.Exec("insert into ItemManagement(ItemCode,ItemName) values (1,'RICE'), (2,'SALT')")
         UI.Run(Sub()
                    Dim f = Forms.Stock_Detail
                    f.Show()
                    f.BtnSearch.PerformClick()
                    Assert.Equal({"enter name to search"}, UI.Shown)
-                   f.TxtSearchItemName.Text = "RICE"
+                   f.TxtSearchItemName.Text = "IC"
                    f.BtnSearch.PerformClick()
                    Assert.Equal({"ItemCode", "ItemName"}, f.DataGridView1.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.HeaderText))
                    Assert.Equal({"1|RICE"}, Shown(f.DataGridView1).Select(Function(r) r.Cells(0).Value.ToString & "|" & r.Cells(1).Value.ToString))

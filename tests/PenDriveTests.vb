@@ -47,4 +47,15 @@ Public Class PenDriveTests
         UI.Run(Sub() Forms.frmUnit.Import.PerformClick())
         Assert.Equal({"1|KG|KILO           |kg|1"}, Rows("select UCode,UName,UmName,USymbol,UFrac from Units"))
     End Sub
+
+    <Fact>
+    Public Sub AnExportToADriveThatIsGoneIsNotReportedAsDone()
+        GARNENO.mdlvariable.gPenDrive = "PX/ITEMS.TXT"
+        UI.Run(Sub()
+                   Forms.ItemManagement.Export.PerformClick()
+                   Forms.frmUnit.Export.PerformClick()
+               End Sub)
+        Assert.Equal(2, UI.Shown.Where(Function(m) m.Contains("PX")).Count)
+        Assert.DoesNotContain("Export Data Successfully!!!", UI.Shown)
+    End Sub
 End Class

@@ -39,7 +39,11 @@ Public Class TransferTests
     <Fact>
     Public Sub DownloadMakesNoFileWhenTheMachineHoldsNoneAndFailsWhenNoneIsConnected()
         Dim target As String = Path.Combine(UI.AppDir, "Backup", "bills.csv")
-        UI.Run(Sub() Forms.Download.txtFilePath.Text = target)
+        UI.Run(Sub()
+                   Forms.Download.txtFilePath.Text = target
+                   ' The status of a download shows on the form.
+                   Assert.True(Forms.Download.lblStatus.Parent.ClientRectangle.Contains(Forms.Download.lblStatus.Bounds))
+               End Sub)
         Download(Function(f) f.RadioButton1, "BBP")
         Assert.False(File.Exists(target))
         Assert.Empty(UI.Shown)

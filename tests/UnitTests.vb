@@ -52,6 +52,42 @@ Public Class UnitTests
     End Sub
 
     <Fact>
+    Public Sub AnUnknownCodeOrAnEditThatCannotBeStoredKeepsTheUnits()
+        UI.Exec("insert into Units values (4,'KG','KILO','kg',1)")
+        UI.Run(Sub()
+                   Form.Show()
+                   UI.Fire(Form.DataGridView_Users, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))
+                   Form.Btn_edit.PerformClick()
+                   Form.txtUCode.Text = "9"
+                   Form.txtUSymbol.Focus()
+                   Assert.Equal({"", ""}, {Form.txtUCode.Text, Form.txtUName.Text})
+               End Sub)
+        Assert.Equal({"Invalid User ID!!!"}, UI.Shown)
+
+        UI.Exec("create trigger refused before insert on Units begin select raise(abort, 'The table refuses the row.'); end")
+        UI.Run(Sub()
+                   Form.txtUCode.Text = "4"
+                   Form.txtUName.Text = "KILO"
+               End Sub)
+        UI.Answers.Enqueue(DialogResult.OK)
+        UI.Run(Sub() Form.Btn_update.PerformClick())
+        Assert.Contains(UI.Shown, Function(m) m.Contains("The table refuses the row."))
+        Assert.Equal({"4|KG|KILO|kg|1"}, Units())
+    End Sub
+
+    <Fact>
+    Public Sub ADoubleClickOnAnEmptyListLoadsNothing()
+        UI.Run(Sub()
+                   Forms.frmuser.Show()
+                   UI.Fire(Forms.frmuser.DataGridView_Users, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))
+                   Assert.Equal("", Forms.frmuser.Txtbox_usrnm.Text)
+                   Form.Show()
+                   UI.Fire(Form.DataGridView_Users, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))
+                   Assert.Equal("", Form.txtUName.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SaveCancelledChangesNothing()
         UI.Run(Sub()
                    Form.Show()

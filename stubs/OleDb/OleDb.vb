@@ -123,8 +123,31 @@ Namespace Global.System.Data.OleDb
             Global.Microsoft.Office.Interop.Excel.XlsxFile.Save(mWorkbook, book)
         End Sub
 
+        Public Function BeginTransaction() As OleDbTransaction
+            Return New OleDbTransaction(Sqlite.BeginTransaction())
+        End Function
+
         Public Sub Dispose() Implements IDisposable.Dispose
             Close()
+        End Sub
+    End Class
+
+    ''' <summary>
+    ''' An SQLite transaction holds its whole connection, so every command on it takes part.
+    ''' </summary>
+    Public Class OleDbTransaction
+        Private ReadOnly mTransaction As SqliteTransaction
+
+        Friend Sub New(ByVal transaction As SqliteTransaction)
+            mTransaction = transaction
+        End Sub
+
+        Public Sub Commit()
+            mTransaction.Commit()
+        End Sub
+
+        Public Sub Rollback()
+            mTransaction.Rollback()
         End Sub
     End Class
 
@@ -149,6 +172,7 @@ Namespace Global.System.Data.OleDb
         Public Property Connection As OleDbConnection
         Public Property CommandText As String
         Public Property CommandType As CommandType = CommandType.Text
+        Public Property Transaction As OleDbTransaction
         Public ReadOnly Property Parameters As New OleDbParameterCollection
 
         Public Sub New()
@@ -231,6 +255,10 @@ Namespace Global.System.Data.OleDb
 
         Public Sub New(ByVal selectCommandText As String, ByVal selectConnection As OleDbConnection)
             mCommand = New OleDbCommand(selectCommandText, selectConnection)
+        End Sub
+
+        Public Sub New(ByVal selectCommand As OleDbCommand)
+            mCommand = selectCommand
         End Sub
 
         Public Function Fill(ByVal dataTable As DataTable) As Integer
