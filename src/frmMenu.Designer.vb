@@ -33,7 +33,7 @@ Partial Class frmMenu
 		Me.lblItemMgmt = New System.Windows.Forms.Label()
 		Me.lblStkMgmt = New System.Windows.Forms.Label()
 		Me.lblChangeUtilityPass = New System.Windows.Forms.Label()
-		Me.lblSystemDateTime = New System.Windows.Forms.Label()
+		Me.lblDownload = New System.Windows.Forms.Label()
 		Me.lblBillOpConfg = New System.Windows.Forms.Label()
 		Me.Label1 = New System.Windows.Forms.Label()
 		Me.lblBills = New System.Windows.Forms.Label()
@@ -137,15 +137,15 @@ Partial Class frmMenu
 		Me.lblChangeUtilityPass.Text = "Change Utility Password"
 		Me.lblChangeUtilityPass.Visible = False
 		'
-		'lblSystemDateTime
+		'lblDownload
 		'
-		Me.lblSystemDateTime.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.lblSystemDateTime.Location = New System.Drawing.Point(207, 228)
-		Me.lblSystemDateTime.Name = "lblSystemDateTime"
-		Me.lblSystemDateTime.Size = New System.Drawing.Size(143, 20)
-		Me.lblSystemDateTime.TabIndex = 26
-		Me.lblSystemDateTime.Text = "Download Data"
-		Me.lblSystemDateTime.Visible = False
+		Me.lblDownload.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.lblDownload.Location = New System.Drawing.Point(207, 228)
+		Me.lblDownload.Name = "lblDownload"
+		Me.lblDownload.Size = New System.Drawing.Size(143, 20)
+		Me.lblDownload.TabIndex = 26
+		Me.lblDownload.Text = "Download Data"
+		Me.lblDownload.Visible = False
 		'
 		'lblBillOpConfg
 		'
@@ -296,7 +296,7 @@ Partial Class frmMenu
 		Me.Panel1.Controls.Add(Me.lblBills)
 		Me.Panel1.Controls.Add(Me.Label1)
 		Me.Panel1.Controls.Add(Me.lblBillOpConfg)
-		Me.Panel1.Controls.Add(Me.lblSystemDateTime)
+		Me.Panel1.Controls.Add(Me.lblDownload)
 		Me.Panel1.Controls.Add(Me.lblChangeUtilityPass)
 		Me.Panel1.Controls.Add(Me.lblStkMgmt)
 		Me.Panel1.Controls.Add(Me.lblItemMgmt)
@@ -486,7 +486,7 @@ Partial Class frmMenu
     Friend WithEvents lblItemMgmt As System.Windows.Forms.Label
     Friend WithEvents lblStkMgmt As System.Windows.Forms.Label
     Friend WithEvents lblChangeUtilityPass As System.Windows.Forms.Label
-    Friend WithEvents lblSystemDateTime As System.Windows.Forms.Label
+    Friend WithEvents lblDownload As System.Windows.Forms.Label
     Friend WithEvents lblBillOpConfg As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents lblBills As System.Windows.Forms.Label

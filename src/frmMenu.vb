@@ -1,8 +1,4 @@
 Imports System.Runtime.InteropServices
-Imports System.Media
-Imports System.Drawing.Font
-Imports VB = Microsoft.VisualBasic
-Imports PC2M_DLL.clsgsSDCCommands
 
 ''' <summary>
 ''' Main menu form. Clicking a label in the left column shows its group of submenu labels on the
@@ -113,7 +109,7 @@ Public Class frmMenu
         lblItemMgmt.Visible = False
         lblStkMgmt.Visible = False
         lblChangeUtilityPass.Visible = False
-        lblSystemDateTime.Visible = False
+        lblDownload.Visible = False
         lblUnit.Visible = False
         lblBarcode.Visible = False
 
@@ -122,7 +118,7 @@ Public Class frmMenu
     Private Sub lblItems_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         lblBillOpConfg.Visible = False
         lblBillHead.Visible = False
-        lblSystemDateTime.Visible = False
+        lblDownload.Visible = False
         lblChangeUtilityPass.Visible = False
 
         lblItemMgmt.Visible = True
@@ -138,7 +134,7 @@ Public Class frmMenu
         lblBillHead.Visible = False
         lblItemMgmt.Visible = False
         lblStkMgmt.Visible = False
-        lblSystemDateTime.Visible = False
+        lblDownload.Visible = False
         lblUnit.Visible = False
         lblBarcode.Visible = False
 
@@ -195,7 +191,7 @@ Public Class frmMenu
         lblBillHead.Visible = False
         lblItemMgmt.Visible = False
         lblStkMgmt.Visible = False
-        lblSystemDateTime.Visible = False
+        lblDownload.Visible = False
         lblUnit.Visible = False
         lblBarcode.Visible = False
         Update_Firmware.Show(Me)
@@ -207,14 +203,14 @@ Public Class frmMenu
         lblItemMgmt.Visible = False
         lblStkMgmt.Visible = False
         lblChangeUtilityPass.Visible = False
-        lblSystemDateTime.Visible = False
+        lblDownload.Visible = False
         lblUnit.Visible = False
         lblBarcode.Visible = False
         frmCommunication.Show(Me)
     End Sub
 
     Private Sub lblSetting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        lblSystemDateTime.Visible = True
+        lblDownload.Visible = True
 
         lblChangeUtilityPass.Visible = False
         lblBillOpConfg.Visible = False
@@ -234,7 +230,7 @@ Public Class frmMenu
         End
     End Sub
 
-    Private Sub Menu_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMenu_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ReadIniFile()
     End Sub
 
@@ -250,7 +246,7 @@ Public Class frmMenu
         lblItemMgmt.Visible = False
         lblStkMgmt.Visible = False
         lblChangeUtilityPass.Visible = False
-        lblSystemDateTime.Visible = False
+        lblDownload.Visible = False
         lblUnit.Visible = False
         lblBarcode.Visible = False
         lblCreateLogo.Visible = False
@@ -264,7 +260,7 @@ Public Class frmMenu
     Private Sub lblItems_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblItems.Click
         lblBillOpConfg.Visible = False
         lblBillHead.Visible = False
-        lblSystemDateTime.Visible = False
+        lblDownload.Visible = False
         lblChangeUtilityPass.Visible = False
 
         lblItemMgmt.Visible = True
@@ -282,7 +278,7 @@ Public Class frmMenu
         lblBillHead.Visible = False
         lblItemMgmt.Visible = False
         lblStkMgmt.Visible = False
-        lblSystemDateTime.Visible = False
+        lblDownload.Visible = False
         lblUnit.Visible = False
         lblBarcode.Visible = False
         lblCreateLogo.Visible = False
@@ -290,7 +286,7 @@ Public Class frmMenu
     End Sub
 
     Private Sub lblSetting_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblSetting.Click
-        lblSystemDateTime.Visible = True
+        lblDownload.Visible = True
 
         lblChangeUtilityPass.Visible = False
         lblBillOpConfg.Visible = False
@@ -311,7 +307,7 @@ Public Class frmMenu
         lblUnit.Visible = False
         lblBarcode.Visible = False
         lblStkMgmt.Visible = False
-        lblSystemDateTime.Visible = False
+        lblDownload.Visible = False
         lblCreateLogo.Visible = False
         lblSendLogo.Visible = False
         If Update_Firmware.Visible = False Then
@@ -327,7 +323,7 @@ Public Class frmMenu
         lblBarcode.Visible = False
         lblStkMgmt.Visible = False
         lblChangeUtilityPass.Visible = False
-        lblSystemDateTime.Visible = False
+        lblDownload.Visible = False
         lblCreateLogo.Visible = False
         lblSendLogo.Visible = False
         If frmCommunication.Visible = False Then
@@ -339,7 +335,7 @@ Public Class frmMenu
     ''' Runs bmp_converter.exe from the application folder as a separate process and does not wait
     ''' for it. If the file is absent, Start throws.
     ''' </summary>
-    Private Sub lblLogoMgmt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblCreateLogo.Click
+    Private Sub lblCreateLogo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblCreateLogo.Click
         Dim Process As System.Diagnostics.Process
         Process = New System.Diagnostics.Process
         Process.StartInfo = New System.Diagnostics.ProcessStartInfo(My.Application.Info.DirectoryPath & "\bmp_converter.exe")
@@ -348,7 +344,7 @@ Public Class frmMenu
 
     End Sub
 
-    Private Sub lblSystemDateTime_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblSystemDateTime.Click
+    Private Sub lblDownload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblDownload.Click
         If Download.Visible = False Then
             Download.Show(Me)
         End If
@@ -373,7 +369,7 @@ Public Class frmMenu
         lblBarcode.Visible = False
         lblStkMgmt.Visible = False
         lblChangeUtilityPass.Visible = False
-        lblSystemDateTime.Visible = False
+        lblDownload.Visible = False
 
     End Sub
 
@@ -389,7 +385,7 @@ Public Class frmMenu
         lblBarcode.Visible = False
         lblStkMgmt.Visible = False
         lblChangeUtilityPass.Visible = False
-        lblSystemDateTime.Visible = False
+        lblDownload.Visible = False
         lblCreateLogo.Visible = True
         lblSendLogo.Visible = True
     End Sub
@@ -399,9 +395,9 @@ Public Class frmMenu
     End Sub
 
     ''' <summary>
-    ''' Despite its name, this handles lblOperator. It opens frmuser and hides all submenu labels.
+    ''' Opens frmuser and hides all submenu labels.
     ''' </summary>
-    Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblOperator.Click
+    Private Sub lblOperator_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblOperator.Click
         If frmuser.Visible = False Then
             frmuser.Show(Me)
         End If
@@ -412,17 +408,17 @@ Public Class frmMenu
         lblBarcode.Visible = False
         lblStkMgmt.Visible = False
         lblChangeUtilityPass.Visible = False
-        lblSystemDateTime.Visible = False
+        lblDownload.Visible = False
         lblCreateLogo.Visible = False
         lblSendLogo.Visible = False
 
     End Sub
 
     Private Sub lblExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblExit.Click
-        Dim iconclick As Short
-        ' MsgBox returns 6 for Yes. Closing raises FormClosed, which ends the whole application.
+        Dim iconclick As MsgBoxResult
+        ' Closing raises FormClosed, which ends the whole application.
         iconclick = MsgBox("Do U Want to Exit?", vbYesNo, "Confirmation")
-        If iconclick = 6 Then
+        If iconclick = MsgBoxResult.Yes Then
             Me.Close()
         Else
 

@@ -14,7 +14,7 @@ Public Class MenuTests
     ''' where a click on it lands.
     ''' </summary>
     Private Shared Function Entries() As String()
-        Dim shown = {Menu.lblBillOpConfg, Menu.lblBillHead, Menu.lblItemMgmt, Menu.lblStkMgmt, Menu.lblUnit, Menu.lblBarcode, Menu.lblChangeUtilityPass, Menu.lblSystemDateTime, Menu.lblCreateLogo, Menu.lblSendLogo}.Where(Function(l) l.Visible).ToArray()
+        Dim shown = {Menu.lblBillOpConfg, Menu.lblBillHead, Menu.lblItemMgmt, Menu.lblStkMgmt, Menu.lblUnit, Menu.lblBarcode, Menu.lblChangeUtilityPass, Menu.lblDownload, Menu.lblCreateLogo, Menu.lblSendLogo}.Where(Function(l) l.Visible).ToArray()
         For Each l In shown
             Assert.Same(l, l.Parent.GetChildAtPoint(New Point(l.Left + l.Width \ 2, l.Top + l.Height \ 2), GetChildAtPointSkip.Invisible))
         Next
@@ -33,7 +33,7 @@ Public Class MenuTests
                    UI.Click(Menu.lblPassword)
                    Assert.Equal({"lblChangeUtilityPass"}, Entries())
                    UI.Click(Menu.lblSetting)
-                   Assert.Equal({"lblSystemDateTime"}, Entries())
+                   Assert.Equal({"lblDownload"}, Entries())
                    UI.Click(Menu.lblLogo)
                    Assert.Equal({"lblCreateLogo", "lblSendLogo"}, Entries())
                    UI.Click(Menu.lblOperator)
@@ -49,7 +49,7 @@ Public Class MenuTests
                        {Menu.lblBillOpConfg, Function() Forms.BillingOpenConfiguration}, {Menu.lblBillHead, Function() Forms.frmHeaderFooter},
                        {Menu.lblItemMgmt, Function() Forms.ItemManagement}, {Menu.lblStkMgmt, Function() Forms.Stock_Detail},
                        {Menu.lblUnit, Function() Forms.frmUnit}, {Menu.lblBarcode, Function() Forms.frmSendBarcode},
-                       {Menu.lblChangeUtilityPass, Function() Forms.Change_Utility_Password}, {Menu.lblSystemDateTime, Function() Forms.Download},
+                       {Menu.lblChangeUtilityPass, Function() Forms.Change_Utility_Password}, {Menu.lblDownload, Function() Forms.Download},
                        {Menu.lblOperator, Function() Forms.frmuser}, {Menu.lblSendLogo, Function() Forms.frmCommunication}}
                    For Each entry In screens
                        UI.Click(entry.Key)

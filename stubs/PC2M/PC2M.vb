@@ -30,8 +30,3 @@ Namespace Global.PC2M
         End Function
     End Class
 End Namespace
-
-Namespace Global.PC2M_DLL
-    Public Class clsgsSDCCommands
-    End Class
-End Namespace
