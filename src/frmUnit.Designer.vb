@@ -40,19 +40,19 @@ Partial Class frmUnit
         Me.Btn_Add = New System.Windows.Forms.Button()
         Me.Btn_update = New System.Windows.Forms.Button()
         Me.Btn_edit = New System.Windows.Forms.Button()
-        Me.DataGridView_Users = New System.Windows.Forms.DataGridView()
+        Me.DataGridView_Units = New System.Windows.Forms.DataGridView()
         Me.lblHeading = New System.Windows.Forms.LinkLabel()
         Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
         Me.Import = New System.Windows.Forms.ToolStripButton()
         Me.Export = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripBtnprint = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripBtnSend = New System.Windows.Forms.ToolStripButton()
         Me.cmbPort = New System.Windows.Forms.ComboBox()
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
         Me.Panel1.SuspendLayout()
         Me.Panel2.SuspendLayout()
-        CType(Me.DataGridView_Users, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView_Units, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ToolStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -250,15 +250,15 @@ Partial Class frmUnit
         Me.Btn_edit.Text = "&EDIT"
         Me.Btn_edit.UseVisualStyleBackColor = False
         '
-        'DataGridView_Users
+        'DataGridView_Units
         '
-        Me.DataGridView_Users.BackgroundColor = System.Drawing.SystemColors.Control
-        Me.DataGridView_Users.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView_Users.GridColor = System.Drawing.SystemColors.ButtonShadow
-        Me.DataGridView_Users.Location = New System.Drawing.Point(39, 259)
-        Me.DataGridView_Users.Name = "DataGridView_Users"
-        Me.DataGridView_Users.Size = New System.Drawing.Size(703, 171)
-        Me.DataGridView_Users.TabIndex = 11
+        Me.DataGridView_Units.BackgroundColor = System.Drawing.SystemColors.Control
+        Me.DataGridView_Units.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView_Units.GridColor = System.Drawing.SystemColors.ButtonShadow
+        Me.DataGridView_Units.Location = New System.Drawing.Point(39, 259)
+        Me.DataGridView_Units.Name = "DataGridView_Units"
+        Me.DataGridView_Units.Size = New System.Drawing.Size(703, 171)
+        Me.DataGridView_Units.TabIndex = 11
         '
         'lblHeading
         '
@@ -275,7 +275,7 @@ Partial Class frmUnit
         '
         'ToolStrip1
         '
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Import, Me.ToolStripSeparator2, Me.Export, Me.ToolStripBtnprint, Me.ToolStripSeparator1})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Import, Me.ToolStripSeparator2, Me.Export, Me.ToolStripBtnSend, Me.ToolStripSeparator1})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip1.Name = "ToolStrip1"
         Me.ToolStrip1.Size = New System.Drawing.Size(823, 25)
@@ -300,15 +300,15 @@ Partial Class frmUnit
         Me.Export.Size = New System.Drawing.Size(23, 22)
         Me.Export.Text = "Export Data To Excel"
         '
-        'ToolStripBtnprint
+        'ToolStripBtnSend
         '
-        Me.ToolStripBtnprint.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
-        Me.ToolStripBtnprint.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripBtnprint.Image = CType(resources.GetObject("ToolStripBtnprint.Image"), System.Drawing.Image)
-        Me.ToolStripBtnprint.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripBtnprint.Name = "ToolStripBtnprint"
-        Me.ToolStripBtnprint.Size = New System.Drawing.Size(23, 22)
-        Me.ToolStripBtnprint.Text = "Send To BBP"
+        Me.ToolStripBtnSend.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.ToolStripBtnSend.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.ToolStripBtnSend.Image = CType(resources.GetObject("ToolStripBtnSend.Image"), System.Drawing.Image)
+        Me.ToolStripBtnSend.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripBtnSend.Name = "ToolStripBtnSend"
+        Me.ToolStripBtnSend.Size = New System.Drawing.Size(23, 22)
+        Me.ToolStripBtnSend.Text = "Send To BBP"
         '
         'cmbPort
         '
@@ -340,7 +340,7 @@ Partial Class frmUnit
         Me.ClientSize = New System.Drawing.Size(823, 537)
         Me.Controls.Add(Me.cmbPort)
         Me.Controls.Add(Me.lblHeading)
-        Me.Controls.Add(Me.DataGridView_Users)
+        Me.Controls.Add(Me.DataGridView_Units)
         Me.Controls.Add(Me.Panel2)
         Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.ToolStrip1)
@@ -352,7 +352,7 @@ Partial Class frmUnit
         Me.Panel1.ResumeLayout(False)
         Me.Panel1.PerformLayout()
         Me.Panel2.ResumeLayout(False)
-        CType(Me.DataGridView_Users, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGridView_Units, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ToolStrip1.ResumeLayout(False)
         Me.ToolStrip1.PerformLayout()
         Me.ResumeLayout(False)
@@ -373,11 +373,11 @@ Partial Class frmUnit
     Friend WithEvents Btn_Add As System.Windows.Forms.Button
     Friend WithEvents Btn_update As System.Windows.Forms.Button
     Friend WithEvents Btn_edit As System.Windows.Forms.Button
-    Friend WithEvents DataGridView_Users As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridView_Units As System.Windows.Forms.DataGridView
     Friend WithEvents Btn_Exit As System.Windows.Forms.Button
     Friend WithEvents lblHeading As System.Windows.Forms.LinkLabel
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
-    Friend WithEvents ToolStripBtnprint As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripBtnSend As System.Windows.Forms.ToolStripButton
     Friend WithEvents cmbPort As System.Windows.Forms.ComboBox
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
     Friend WithEvents Label1 As System.Windows.Forms.Label

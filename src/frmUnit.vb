@@ -11,8 +11,7 @@ Imports Microsoft.Office.Interop
 Public Class frmUnit
 
     Dim procflag As String
-    '*************************frmuser_KeyDown*****************************'
-    Private Sub frmuser_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmUnit_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
         If e.KeyCode = Keys.Enter Then
             ' Enter moves focus to the next control like Tab. This needs KeyPreview, which the
@@ -22,32 +21,30 @@ Public Class frmUnit
 
     End Sub
 
-    '*************************frmuser_Load****************************'
-    Private Sub frmuser_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmUnit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim i As Short
         ' Fills cmbPort with the serial ports present when the form opens. A port plugged in later
         ' does not appear until the form is reopened.
         For i = 0 To My.Computer.Ports.SerialPortNames.Count - 1
-            cmbPort.Items.Add(My.Computer.Ports.SerialPortNames.Item(i).ToString)
+            cmbPort.Items.Add(My.Computer.Ports.SerialPortNames.Item(i))
         Next
 
         Me.KeyPreview = True
         Panel1.Enabled = False
         fillGrid()
 
-        DataGridView_Users.ReadOnly = True
-        DataGridView_Users.RowHeadersVisible = False
-        DataGridView_Users.EnableHeadersVisualStyles = False
-        DataGridView_Users.ColumnHeadersDefaultCellStyle.BackColor = Color.Orange
-        DataGridView_Users.ColumnHeadersDefaultCellStyle.ForeColor = Color.Black
-        DataGridView_Users.Font = New Font("ARIAL", 9, FontStyle.Bold)
-        DataGridView_Users.AllowUserToResizeColumns = False
-        DataGridView_Users.AllowUserToOrderColumns = False
-        DataGridView_Users.AllowUserToResizeRows = False
+        DataGridView_Units.ReadOnly = True
+        DataGridView_Units.RowHeadersVisible = False
+        DataGridView_Units.EnableHeadersVisualStyles = False
+        DataGridView_Units.ColumnHeadersDefaultCellStyle.BackColor = Color.Orange
+        DataGridView_Units.ColumnHeadersDefaultCellStyle.ForeColor = Color.Black
+        DataGridView_Units.Font = New Font("ARIAL", 9, FontStyle.Bold)
+        DataGridView_Units.AllowUserToResizeColumns = False
+        DataGridView_Units.AllowUserToOrderColumns = False
+        DataGridView_Units.AllowUserToResizeRows = False
 
     End Sub
 
-    '*************************Btn_Add_Click*****************************'
     Private Sub Btn_Add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Add.Click
         fillGrid()
         On Error GoTo Errhand
@@ -63,11 +60,11 @@ Errhand:
 
     End Sub
 
-    Sub new_User()
+    Sub new_Unit()
 
 
         Try
-            Dim temp As String = Open_DB_Connection()
+            Open_DB_Connection()
             Dim Code As Integer
             Dim num As Integer
             Dim sqlstr As New OleDbCommand("select UCode from Units", cn)
@@ -81,7 +78,7 @@ Errhand:
                     num = dr("UCode")
 
                 End While
-                Code = Integer.Parse(num)
+                Code = num
                 Code = Code + 1
                 txtUCode.Text = Code.ToString
             Else
@@ -99,22 +96,21 @@ Errhand:
 
     End Sub
 
-    ' AD *****************inserting Data into the Database*************************
-    Sub insert_User()
+    ' Inserts the unit into the database.
+    Sub insert_Unit()
 
 
-        Dim temp As String
         Dim sqlstr As OleDbCommand
 
         Dim flag As Boolean = True
 
-        If txtUName.Text.ToString.Length = 0 Or txtUMName.Text.ToString.Length = 0 Then flag = False
+        If txtUName.Text.Length = 0 Or txtUMName.Text.Length = 0 Then flag = False
 
         If flag = True Then
 
             Try
 
-                temp = Open_DB_Connection()
+                Open_DB_Connection()
                 ' UCode and UFrac are put into the SQL as numbers through Val and IIf. The three
                 ' text fields go in as ? parameters, which OleDb matches by position, not by name,
                 ' so the AddWithValue calls must stay in the order UName, UmName, USymbol.
@@ -149,9 +145,7 @@ Errhand:
 
     End Sub
 
-    '*************************Btn_Cancel_Click*****************************'
-    '         This module is used for to cancel modules and clears data from the screen
-    '**********************************************************************
+    ' Cancels the entry and clears the code from the screen.
     Private Sub Btn_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         Btn_Add.Enabled = True
@@ -162,7 +156,7 @@ Errhand:
         txtUCode.Enabled = False
     End Sub
 
-    ' AE *************Enabling TextBoxes for input of data *******************
+    ' Enables the text boxes for input.
     Private Sub Btn_edit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_edit.Click
 
         ' Val of an empty or non-numeric code is 0, so editing needs a unit loaded first.
@@ -172,7 +166,7 @@ Errhand:
             Exit Sub
         End If
 
-        DataGridView_Users.Enabled = True
+        DataGridView_Units.Enabled = True
         Panel1.Enabled = True
         EnableControls(Panel1)
         txtUCode.Enabled = True
@@ -180,7 +174,7 @@ Errhand:
         Btn_update.Enabled = True
     End Sub
 
-    '  AC******************** Showing Row Data in Data grid  ******************
+    ' Shows the units in the grid.
     Sub fillGrid()
 
 
@@ -188,18 +182,18 @@ Errhand:
 
         Try
 
-            Dim temp As String = Open_DB_Connection()
+            Open_DB_Connection()
 
-            DataGridView_Users.DataSource = Nothing
+            DataGridView_Units.DataSource = Nothing
 
             Dim mySqlDa As New OleDbDataAdapter("Select *  from Units order by Ucode ", cn)
 
             mySqlDa.Fill(dtbl1)
 
-            DataGridView_Users.DataSource = dtbl1
+            DataGridView_Units.DataSource = dtbl1
             ' Columns(1) is the second column that Select * returns from Units. This line assumes
             ' the table has at least two columns.
-            DataGridView_Users.Columns.Item(1).Width = 232
+            DataGridView_Units.Columns.Item(1).Width = 232
 
             mySqlDa.Dispose()
             dtbl1.Dispose()
@@ -211,34 +205,32 @@ Errhand:
         End Try
     End Sub
 
-    Private Sub DataGridView_Users_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DataGridView_Users.MouseDoubleClick
+    Private Sub DataGridView_Units_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DataGridView_Units.MouseDoubleClick
 
         ' An empty list has no current row, and nothing to load.
-        If DataGridView_Users.CurrentRow Is Nothing Then Exit Sub
+        If DataGridView_Units.CurrentRow Is Nothing Then Exit Sub
         Panel1.Enabled = False
         ' Setting txtUCode.Text fires its TextChanged handler, which loads the other fields from
         ' the database. Clearing procflag makes a later save replace this row instead of taking a
         ' new code.
-        txtUCode.Text = DataGridView_Users.CurrentRow.Cells(0).Value
-        txtUName.Text = DataGridView_Users.CurrentRow.Cells(1).Value
+        txtUCode.Text = DataGridView_Units.CurrentRow.Cells(0).Value
+        txtUName.Text = DataGridView_Units.CurrentRow.Cells(1).Value
         procflag = ""
 
     End Sub
 
 
-    '****************** In user code +++++ *******************
-    '*****************************************
-    Private Sub Txtbox_usrcode_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtUCode.LostFocus
+    Private Sub txtUCode_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtUCode.LostFocus
         On Error GoTo Errhand
-        Dim usr As String = Open_DB_Connection()
+        Open_DB_Connection()
 
-        Dim usrcode As OleDbCommand
+        Dim cmd As OleDbCommand
 
         If Val(txtUCode.Text) = 0 Then
             Exit Sub
         End If
-        usrcode = New OleDbCommand("select * from Units where Ucode=" & Val(txtUCode.Text), cn)
-        usrcode.ExecuteNonQuery()
+        cmd = New OleDbCommand("select * from Units where Ucode=" & Val(txtUCode.Text), cn)
+        cmd.ExecuteNonQuery()
 
         ' After the TextChanged lookup, an empty name means no unit was found for this code.
         If Len(Trim(txtUName.Text)) < 1 Then
@@ -253,8 +245,7 @@ Errhand:
         MsgBox(Err.Description, MsgBoxStyle.Critical, "Error!")
 
     End Sub
-    ' AH ******************* In user code ++++ *******************
-    Private Sub Txtbox_usrcode_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtUCode.TextChanged
+    Private Sub txtUCode_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtUCode.TextChanged
 
         Dim num As Integer
 
@@ -266,7 +257,7 @@ Errhand:
 
         Try
 
-            Dim temp As String = Open_DB_Connection()
+            Open_DB_Connection()
 
 
             Dim sqlstr As New OleDbCommand("select * from Units where Ucode=" & num, cn)
@@ -301,25 +292,22 @@ Errhand:
         End Try
     End Sub
 
-    ' AC *********************Update Data When user Change data object ********************
+    ' Updates the unit when the user changes its data.
     Sub update_Data()
 
-        ' The old row is deleted before insert_User runs its empty-field checks.
+        ' The old row is deleted before insert_Unit runs its empty-field checks.
         tDataRtn.ExecNoQry("Delete from units where ucode=" & Val(txtUCode.Text))
-        insert_User()
+        insert_Unit()
 
     End Sub
 
-    ' AE *********************Update Data When user Change data object ********************
     Private Sub Btn_update_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_update.Click
         SaveRec()
         CreateUnit()
         fillGrid()
     End Sub
 
-    '*************************delete_Data*****************************'
-    '         This module is used to delete the unit from the Database
-    '**********************************************************************
+    ' Deletes the unit from the database.
     Sub delete_Data()
         Try
 
@@ -340,7 +328,7 @@ Errhand:
         End If
 
         Panel1.Enabled = True
-        DataGridView_Users.Enabled = True
+        DataGridView_Units.Enabled = True
 
         If txtUCode.Text = "" Then
             MsgBox("Please Enter User Code")
@@ -360,9 +348,8 @@ Errhand:
     End Sub
 
     Private Sub Btn_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Exit.Click
-        Dim answer As Short
+        Dim answer As MsgBoxResult
 
-        ' MsgBox returns a MsgBoxResult, which is compared here with vbYes.
         answer = MsgBox("Do U Want to Exit?", vbYesNo, "Confirmation")
 
 
@@ -374,15 +361,15 @@ Errhand:
 
     End Sub
 
-    Private Sub Txtbox_usrcode_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtUCode.Validated
+    Private Sub txtUCode_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtUCode.Validated
 
     End Sub
 
-    Private Sub DataGridView_Users_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView_Users.CellContentClick
+    Private Sub DataGridView_Units_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView_Units.CellContentClick
 
     End Sub
 
-    Private Sub ToolStripBtnprint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripBtnprint.Click
+    Private Sub ToolStripBtnSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripBtnSend.Click
         If cmbPort.Text.Length > 0 Then
             ' UNITS.txt is removed before CreateUnit runs, and then that same path is uploaded to
             ' the selected port. Nothing happens when no port is chosen.
@@ -415,7 +402,7 @@ Errhand:
     Private Sub SaveRec()
         On Error GoTo Errhand
 
-        Dim ch As Short
+        Dim ch As MsgBoxResult
 
         If Val(txtUCode.Text) = 0 Then
             MsgBox("Please Enter Unit Code!!!", MsgBoxStyle.Critical, "Error!")
@@ -446,8 +433,8 @@ Errhand:
             ' two stand together in one transaction, so a failed insert leaves the row as it was.
             tDataRtn.BeginTrans()
             tDataRtn.ExecNoQry("delete from Units where UCode=" & Val(txtUCode.Text))
-            DataGridView_Users.DataSource = tDataRtn.RtnDataTable("select UCode,UName,UmName,USymbol,UFrac From  Units order by UCode")
-            DataGridView_Users.RowHeadersVisible = False
+            DataGridView_Units.DataSource = tDataRtn.RtnDataTable("select UCode,UName,UmName,USymbol,UFrac From  Units order by UCode")
+            DataGridView_Units.RowHeadersVisible = False
         End If
 
         ' Insert runs for every procflag except "D", and no code in this class sets "D".
@@ -464,8 +451,8 @@ Errhand:
             ' string literals.
             tDataRtn.ExecNoQry("insert into Units(UCode,UName,UmName,USymbol,UFrac) values(" & Val(txtUCode.Text) & ",'" & Trim(txtUName.Text).Replace("'", "''") & "','" & Trim(txtUMName.Text).Replace("'", "''") & "','" & Trim(txtUSymbol.Text).Replace("'", "''") & "'," & IIf(CheckBox1.Checked = True, 1, 0) & "   )")
             tDataRtn.CommitTrans()
-            DataGridView_Users.DataSource = tDataRtn.RtnDataTable("select UCode,UName,UmName,USymbol,UFrac From  Units order by UCode")
-            DataGridView_Users.RowHeadersVisible = False
+            DataGridView_Units.DataSource = tDataRtn.RtnDataTable("select UCode,UName,UmName,USymbol,UFrac From  Units order by UCode")
+            DataGridView_Units.RowHeadersVisible = False
         End If
         fillGrid()
 
@@ -490,7 +477,7 @@ Errhand:
                 .ShowDialog()
                 If .FileName.Trim.Length > 0 Then
                     If ImportFromExcel_UNIT(.FileName) = True Then
-                        DataGridView_Users.DataSource = tDataRtn.RtnDataTable("select UCode,UName,UmName,USymbol From  Units order by UCode")
+                        DataGridView_Units.DataSource = tDataRtn.RtnDataTable("select UCode,UName,UmName,USymbol From  Units order by UCode")
                         MsgBox("Import Data Successfully!!!", , "")
                     End If
                 End If
@@ -510,7 +497,7 @@ Errhand:
             End If
         End If
 
-        DataGridView_Users.DataSource = tDataRtn.RtnDataTable("select UCode,UName,UmName,USymbol From  Units order by UCode")
+        DataGridView_Units.DataSource = tDataRtn.RtnDataTable("select UCode,UName,UmName,USymbol From  Units order by UCode")
     End Sub
 
     Private Sub Export_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Export.Click

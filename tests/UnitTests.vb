@@ -16,7 +16,7 @@ Public Class UnitTests
         UI.Exec("insert into Units values (4,'KG','KILO','kg',1)")
         UI.Run(Sub()
                    Form.Show()
-                   Assert.Equal(1, Shown(Form.DataGridView_Users).Count)
+                   Assert.Equal(1, Shown(Form.DataGridView_Units).Count)
                    Form.Btn_Add.PerformClick()
                    Assert.Equal("5", Form.txtUCode.Text)
                    Form.txtUName.Text = "LTR"
@@ -30,8 +30,8 @@ Public Class UnitTests
         Assert.Contains("05,LTR                 ,LITRE          ,l    ,1@", TextFile("UNITS.txt"))
 
         UI.Run(Sub()
-                   Form.DataGridView_Users.CurrentCell = Form.DataGridView_Users.Rows(1).Cells(0)
-                   UI.Fire(Form.DataGridView_Users, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))
+                   Form.DataGridView_Units.CurrentCell = Form.DataGridView_Units.Rows(1).Cells(0)
+                   UI.Fire(Form.DataGridView_Units, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))
                    Assert.Equal("LITRE", Form.txtUMName.Text)
                    Form.Btn_edit.PerformClick()
                    Form.txtUName.Text = "LITRE"
@@ -42,10 +42,10 @@ Public Class UnitTests
         Assert.Contains("05,LITRE", TextFile("UNITS.txt"))
 
         UI.Run(Sub()
-                   Form.DataGridView_Users.CurrentCell = Form.DataGridView_Users.Rows(0).Cells(0)
-                   UI.Fire(Form.DataGridView_Users, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))
+                   Form.DataGridView_Units.CurrentCell = Form.DataGridView_Units.Rows(0).Cells(0)
+                   UI.Fire(Form.DataGridView_Units, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))
                    Form.Btn_delete.PerformClick()
-                   Assert.Equal(1, Shown(Form.DataGridView_Users).Count)
+                   Assert.Equal(1, Shown(Form.DataGridView_Units).Count)
                End Sub)
         Assert.Contains("Data Deleted Successfully", UI.Shown)
         Assert.Equal({"5|LITRE|LITRE|l|1"}, Units())
@@ -56,7 +56,7 @@ Public Class UnitTests
         UI.Exec("insert into Units values (4,'KG','KILO','kg',1)")
         UI.Run(Sub()
                    Form.Show()
-                   UI.Fire(Form.DataGridView_Users, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))
+                   UI.Fire(Form.DataGridView_Units, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))
                    Form.Btn_edit.PerformClick()
                    Form.txtUCode.Text = "9"
                    Form.txtUSymbol.Focus()
@@ -82,7 +82,7 @@ Public Class UnitTests
                    UI.Fire(Forms.frmuser.DataGridView_Users, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))
                    Assert.Equal("", Forms.frmuser.Txtbox_usrnm.Text)
                    Form.Show()
-                   UI.Fire(Form.DataGridView_Users, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))
+                   UI.Fire(Form.DataGridView_Units, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))
                    Assert.Equal("", Form.txtUName.Text)
                End Sub)
     End Sub
@@ -108,7 +108,7 @@ Public Class UnitTests
         UI.Run(Sub()
                    Form.Show()
                    Form.cmbPort.Text = "BBP"
-                   Form.ToolStripBtnprint.PerformClick()
+                   Form.ToolStripBtnSend.PerformClick()
                End Sub)
         Assert.Equal(TextFile("UNITS.txt"), IO.File.ReadAllText(IO.Path.Combine(UI.Machine, "UNITS.txt")))
         Assert.Contains("Data Send Successfully", UI.Shown)
