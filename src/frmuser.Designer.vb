@@ -26,8 +26,8 @@ Partial Class frmuser
         Me.Panel1 = New System.Windows.Forms.Panel
         Me.txtAgentID = New System.Windows.Forms.TextBox
         Me.Label1 = New System.Windows.Forms.Label
-        Me.txtbox_repass = New System.Windows.Forms.TextBox
-        Me.Lbl_repass = New System.Windows.Forms.Label
+        Me.txtbox_flag = New System.Windows.Forms.TextBox
+        Me.Lbl_flag = New System.Windows.Forms.Label
         Me.Txtbox_pass = New System.Windows.Forms.TextBox
         Me.Lbl_pass = New System.Windows.Forms.Label
         Me.lbl_nm = New System.Windows.Forms.Label
@@ -43,7 +43,7 @@ Partial Class frmuser
         Me.DataGridView_Users = New System.Windows.Forms.DataGridView
         Me.lblHeading = New System.Windows.Forms.LinkLabel
         Me.ToolStrip1 = New System.Windows.Forms.ToolStrip
-        Me.ToolStripBtnprint = New System.Windows.Forms.ToolStripButton
+        Me.ToolStripBtnSend = New System.Windows.Forms.ToolStripButton
         Me.cmbPort = New System.Windows.Forms.ComboBox
         Me.Panel1.SuspendLayout()
         Me.Panel2.SuspendLayout()
@@ -56,8 +56,8 @@ Partial Class frmuser
         Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel1.Controls.Add(Me.txtAgentID)
         Me.Panel1.Controls.Add(Me.Label1)
-        Me.Panel1.Controls.Add(Me.txtbox_repass)
-        Me.Panel1.Controls.Add(Me.Lbl_repass)
+        Me.Panel1.Controls.Add(Me.txtbox_flag)
+        Me.Panel1.Controls.Add(Me.Lbl_flag)
         Me.Panel1.Controls.Add(Me.Txtbox_pass)
         Me.Panel1.Controls.Add(Me.Lbl_pass)
         Me.Panel1.Controls.Add(Me.lbl_nm)
@@ -89,25 +89,25 @@ Partial Class frmuser
         Me.Label1.TabIndex = 14
         Me.Label1.Text = "Agent ID :"
         '
-        'txtbox_repass
+        'txtbox_flag
         '
-        Me.txtbox_repass.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtbox_repass.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtbox_repass.Location = New System.Drawing.Point(324, 142)
-        Me.txtbox_repass.MaxLength = 1
-        Me.txtbox_repass.Name = "txtbox_repass"
-        Me.txtbox_repass.Size = New System.Drawing.Size(34, 26)
-        Me.txtbox_repass.TabIndex = 4
+        Me.txtbox_flag.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtbox_flag.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtbox_flag.Location = New System.Drawing.Point(324, 142)
+        Me.txtbox_flag.MaxLength = 1
+        Me.txtbox_flag.Name = "txtbox_flag"
+        Me.txtbox_flag.Size = New System.Drawing.Size(34, 26)
+        Me.txtbox_flag.TabIndex = 4
         '
-        'Lbl_repass
+        'Lbl_flag
         '
-        Me.Lbl_repass.AutoSize = True
-        Me.Lbl_repass.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Lbl_repass.Location = New System.Drawing.Point(277, 147)
-        Me.Lbl_repass.Name = "Lbl_repass"
-        Me.Lbl_repass.Size = New System.Drawing.Size(41, 16)
-        Me.Lbl_repass.TabIndex = 12
-        Me.Lbl_repass.Text = "Flag :"
+        Me.Lbl_flag.AutoSize = True
+        Me.Lbl_flag.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_flag.Location = New System.Drawing.Point(277, 147)
+        Me.Lbl_flag.Name = "Lbl_flag"
+        Me.Lbl_flag.Size = New System.Drawing.Size(41, 16)
+        Me.Lbl_flag.TabIndex = 12
+        Me.Lbl_flag.Text = "Flag :"
         '
         'Txtbox_pass
         '
@@ -271,22 +271,22 @@ Partial Class frmuser
         '
         'ToolStrip1
         '
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripBtnprint})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripBtnSend})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip1.Name = "ToolStrip1"
         Me.ToolStrip1.Size = New System.Drawing.Size(823, 25)
         Me.ToolStrip1.TabIndex = 77
         Me.ToolStrip1.Text = "ToolStrip1"
         '
-        'ToolStripBtnprint
+        'ToolStripBtnSend
         '
-        Me.ToolStripBtnprint.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
-        Me.ToolStripBtnprint.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripBtnprint.Image = CType(resources.GetObject("ToolStripBtnprint.Image"), System.Drawing.Image)
-        Me.ToolStripBtnprint.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripBtnprint.Name = "ToolStripBtnprint"
-        Me.ToolStripBtnprint.Size = New System.Drawing.Size(23, 22)
-        Me.ToolStripBtnprint.Text = "Send To BBP"
+        Me.ToolStripBtnSend.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.ToolStripBtnSend.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.ToolStripBtnSend.Image = CType(resources.GetObject("ToolStripBtnSend.Image"), System.Drawing.Image)
+        Me.ToolStripBtnSend.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripBtnSend.Name = "ToolStripBtnSend"
+        Me.ToolStripBtnSend.Size = New System.Drawing.Size(23, 22)
+        Me.ToolStripBtnSend.Text = "Send To BBP"
         '
         'cmbPort
         '
@@ -328,15 +328,15 @@ Partial Class frmuser
     Friend WithEvents Txtbox_usrnm As System.Windows.Forms.TextBox
     Friend WithEvents Txtbox_usrcode As System.Windows.Forms.TextBox
     Friend WithEvents Lbl_usrcode As System.Windows.Forms.Label
-    Friend WithEvents txtbox_repass As System.Windows.Forms.TextBox
-    Friend WithEvents Lbl_repass As System.Windows.Forms.Label
+    Friend WithEvents txtbox_flag As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_flag As System.Windows.Forms.Label
     Friend WithEvents Txtbox_pass As System.Windows.Forms.TextBox
     Friend WithEvents Lbl_pass As System.Windows.Forms.Label
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents DataGridView_Users As System.Windows.Forms.DataGridView
     Friend WithEvents lblHeading As System.Windows.Forms.LinkLabel
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
-    Friend WithEvents ToolStripBtnprint As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripBtnSend As System.Windows.Forms.ToolStripButton
     Friend WithEvents cmbPort As System.Windows.Forms.ComboBox
     Friend WithEvents txtAgentID As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label

@@ -10,7 +10,7 @@ Public Class frmuser
     Private Sub frmuser_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim i As Int16
         For i = 0 To My.Computer.Ports.SerialPortNames.Count - 1
-            cmbPort.Items.Add(My.Computer.Ports.SerialPortNames.Item(i).ToString)
+            cmbPort.Items.Add(My.Computer.Ports.SerialPortNames.Item(i))
         Next
         Me.KeyPreview = True
         Panel1.Enabled = False
@@ -43,7 +43,7 @@ Public Class frmuser
         On Error GoTo ErrHnd
         tCntrFormat.ClearText(Panel1.Controls)
         Call EnableControls(Panel1)
-        procflag = Chr(65) '"A"
+        procflag = "A"
         Txtbox_usrcode.Text = tDataRtn.GetMaxNo("usercode", "agent", "")
         txtAgentID.Focus()
         Exit Sub
@@ -56,10 +56,9 @@ ErrHnd:
     Public Sub new_User()
         Dim cmd As OleDb.OleDbCommand
         Dim dtReader As OleDb.OleDbDataReader
-        Dim str As String
         Dim userid As Integer
         Try
-            str = Open_DB_Connection()
+            Open_DB_Connection()
 
             cmd = New OleDb.OleDbCommand("select usercode from agent", cn)
             dtReader = cmd.ExecuteReader
@@ -67,7 +66,6 @@ ErrHnd:
                 While dtReader.Read
                     userid = dtReader.Item("usercode")
                 End While
-                userid = Integer.Parse(userid)
                 userid = userid + 1
                 Txtbox_usrcode.Text = userid.ToString()
             Else
@@ -82,27 +80,22 @@ ErrHnd:
     End Sub
 
     Public Sub insert_User()
-        Dim user_id, Runno As String
+        Dim user_id As String
         Dim u_code As Integer
         Dim password As String
-        Dim rep_pass As String
         Dim b As Boolean = True
-        Dim flage As Boolean = False
-        Dim Connectionstring As String
         Dim cmd As OleDb.OleDbCommand
 
         u_code = Val(Txtbox_usrcode.Text)
-        u_code = Val(u_code)
 
         user_id = Txtbox_usrnm.Text.Trim()
         password = Txtbox_pass.Text.Trim()
-        rep_pass = txtbox_repass.Text.Trim()
         If user_id.Equals("") Or password.Equals("") Then
             b = False
         End If
         If b = True Then
             Try
-                Connectionstring = Open_DB_Connection()
+                Open_DB_Connection()
                 Dim sqlstring As String
                 sqlstring = "insert into agent(usercode,ccode,username,paswrd,flag) values(?,?,?,?,?)"
                 cmd = New OleDb.OleDbCommand(sqlstring, cn)
@@ -110,14 +103,14 @@ ErrHnd:
                 cmd.Parameters.AddWithValue("?", Val(txtAgentID.Text))
                 cmd.Parameters.AddWithValue("?", user_id)
                 cmd.Parameters.AddWithValue("?", password)
-                cmd.Parameters.AddWithValue("?", txtbox_repass.Text.Trim)
+                cmd.Parameters.AddWithValue("?", txtbox_flag.Text.Trim)
                 cmd.ExecuteNonQuery()
                 Call CreateOpText()
                 MsgBox("User Entered Successfully")
                 Txtbox_usrcode.Clear()
                 Txtbox_usrnm.Clear()
                 Txtbox_pass.Clear()
-                txtbox_repass.Clear()
+                txtbox_flag.Clear()
                 txtAgentID.Text = ""
             Catch ex As Exception
                 MsgBox(ex.Message)
@@ -132,7 +125,7 @@ ErrHnd:
             Txtbox_usrcode.Clear()
             Txtbox_usrnm.Clear()
             Txtbox_pass.Clear()
-            txtbox_repass.Clear()
+            txtbox_flag.Clear()
             Txtbox_usrnm.Focus()
         End If
     End Sub
@@ -174,8 +167,7 @@ ErrHnd:
     Private Sub Txtbox_usrcode_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txtbox_usrcode.LostFocus
         On Error GoTo ErrHnd
         Dim cmd As OleDb.OleDbCommand
-        Dim mystr As String
-        mystr = MdlFileHandling.Open_DB_Connection()
+        MdlFileHandling.Open_DB_Connection()
         If Val(Txtbox_usrcode.Text) <> 0 Then
             cmd = New OleDb.OleDbCommand("select * from agent where usercode=" & Val(Txtbox_usrcode.Text), cn)
             cmd.ExecuteNonQuery()
@@ -198,7 +190,6 @@ ErrHnd:
         Dim user_code As Integer
         Dim user_id As String = Nothing
         Dim pass As String = Nothing
-        Dim Connectionstring As String
         Try
             user_code = Txtbox_usrcode.Text
         Catch ex As Exception
@@ -206,16 +197,16 @@ ErrHnd:
         End Try
         Try
 
-            Connectionstring = Open_DB_Connection()
+            Open_DB_Connection()
             cmd = New OleDb.OleDbCommand("select * from agent where usercode=" & user_code, cn)
             dtReader = cmd.ExecuteReader
             txtAgentID.Text = ""
-            txtbox_repass.Text = ""
+            txtbox_flag.Text = ""
             While dtReader.Read()
                 user_id = dtReader.Item("username").ToString()
                 pass = dtReader.Item("paswrd").ToString()
                 txtAgentID.Text = dtReader.Item("CCODE").ToString()
-                txtbox_repass.Text = dtReader.Item("FLAG").ToString()
+                txtbox_flag.Text = dtReader.Item("FLAG").ToString()
 
             End While
             Me.Txtbox_usrnm.Text = user_id
@@ -228,7 +219,6 @@ ErrHnd:
     End Sub
 
     Public Sub update_Data()
-        Dim user_code As String
         tDataRtn.ExecNoQry("Delete from agent where usercode=" & Val(Txtbox_usrcode.Text))
         insert_User()
 
@@ -243,13 +233,12 @@ ErrHnd:
         Dim user_code As Integer
         Dim cmd As OleDb.OleDbCommand
         Dim dtReader As OleDb.OleDbDataReader
-        Dim Connectionstring As String
         Try
             user_code = Txtbox_usrcode.Text
         Catch ex As Exception
         End Try
         Try
-            Connectionstring = Open_DB_Connection()
+            Open_DB_Connection()
             cmd = New OleDb.OleDbCommand("delete from agent where usercode=" & user_code, cn)
             dtReader = cmd.ExecuteReader
             MsgBox("Data Deleted Successfully")
@@ -273,13 +262,13 @@ ErrHnd:
             Txtbox_usrcode.Clear()
             Txtbox_usrnm.Clear()
             Txtbox_pass.Clear()
-            txtbox_repass.Clear()
+            txtbox_flag.Clear()
         End If
 
     End Sub
     Private Sub Btn_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Exit.Click
 
-        Dim iValue As Int16
+        Dim iValue As MsgBoxResult
         iValue = MsgBox("Do U Want to Exit?", MsgBoxStyle.YesNo, "Confirmation")
         If iValue = vbYes Then
             Me.Close()
@@ -294,7 +283,7 @@ ErrHnd:
 
     End Sub
 
-    Private Sub ToolStripBtnprint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripBtnprint.Click
+    Private Sub ToolStripBtnSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripBtnSend.Click
 
         If cmbPort.Text.Length > 0 Then
             If System.IO.File.Exists(gAppPath & "\textfile\AGENTS.txt") = True Then
@@ -311,7 +300,7 @@ ErrHnd:
     End Sub
     Private Sub SaveRec()
         On Error GoTo ErrHnd
-        Dim retVal As Short
+        Dim retVal As MsgBoxResult
         If txtAgentID.Text.Trim.Length < 1 Then
             MsgBox("Please enter User Code!!!", MsgBoxStyle.OkOnly, "Error!")
             txtAgentID.Focus()
@@ -352,7 +341,7 @@ ErrHnd:
                                   "(" & Val(Txtbox_usrcode.Text) & _
                                   ",'" & Replace(Trim(txtAgentID.Text), "'", "''") & "','" & Replace(Trim(Txtbox_usrnm.Text), "'", "''") & _
                                   "' ,'" & Replace(Trim(Txtbox_pass.Text), "'", "''") & _
-                                  "' ,'" & Val(txtbox_repass.Text) & "' )")
+                                  "' ,'" & Val(txtbox_flag.Text) & "' )")
             tDataRtn.CommitTrans()
             DataGridView_Users.DataSource = tDataRtn.RtnDataTable("select usercode,ccode,username,FLAG From  agent order by usercode")
             DataGridView_Users.RowHeadersVisible = False

@@ -27,7 +27,7 @@ Public Class OperatorTests
                    Form.txtAgentID.Text = "A4"
                    Form.Txtbox_usrnm.Text = "JOHN"
                    Form.Txtbox_pass.Text = "AB12"
-                   Form.txtbox_repass.Text = "1"
+                   Form.txtbox_flag.Text = "1"
                End Sub)
         UI.Answers.Enqueue(DialogResult.OK)
         UI.Run(Sub() Form.Btn_update.PerformClick())
@@ -92,7 +92,7 @@ Public Class OperatorTests
         UI.Run(Sub()
                    Form.Show()
                    Form.cmbPort.Text = "BBP"
-                   Form.ToolStripBtnprint.PerformClick()
+                   Form.ToolStripBtnSend.PerformClick()
                End Sub)
         Assert.Equal(TextFile("AGENTS.txt"), IO.File.ReadAllText(IO.Path.Combine(UI.Machine, "AGENTS.txt")))
         Assert.Contains("Data Send Successfully", UI.Shown)
