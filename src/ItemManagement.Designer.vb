@@ -24,7 +24,7 @@ Partial Class ItemManagement
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ItemManagement))
         Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
-        Me.ToolStripBtnprint = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripBtnSend = New System.Windows.Forms.ToolStripButton()
         Me.Import = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
         Me.Export = New System.Windows.Forms.ToolStripButton()
@@ -94,22 +94,22 @@ Partial Class ItemManagement
         '
         'ToolStrip1
         '
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripBtnprint, Me.Import, Me.ToolStripSeparator3, Me.Export, Me.ToolStripSeparator2})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripBtnSend, Me.Import, Me.ToolStripSeparator3, Me.Export, Me.ToolStripSeparator2})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip1.Name = "ToolStrip1"
         Me.ToolStrip1.Size = New System.Drawing.Size(840, 25)
         Me.ToolStrip1.TabIndex = 0
         Me.ToolStrip1.Text = "ToolStrip1"
         '
-        'ToolStripBtnprint
+        'ToolStripBtnSend
         '
-        Me.ToolStripBtnprint.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
-        Me.ToolStripBtnprint.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripBtnprint.Image = CType(resources.GetObject("ToolStripBtnprint.Image"), System.Drawing.Image)
-        Me.ToolStripBtnprint.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripBtnprint.Name = "ToolStripBtnprint"
-        Me.ToolStripBtnprint.Size = New System.Drawing.Size(23, 22)
-        Me.ToolStripBtnprint.Text = "Send To BBP"
+        Me.ToolStripBtnSend.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.ToolStripBtnSend.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.ToolStripBtnSend.Image = CType(resources.GetObject("ToolStripBtnSend.Image"), System.Drawing.Image)
+        Me.ToolStripBtnSend.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripBtnSend.Name = "ToolStripBtnSend"
+        Me.ToolStripBtnSend.Size = New System.Drawing.Size(23, 22)
+        Me.ToolStripBtnSend.Text = "Send To BBP"
         '
         'Import
         '
@@ -792,7 +792,7 @@ Partial Class ItemManagement
     Friend WithEvents TxtSearchItemName As System.Windows.Forms.TextBox
     Friend WithEvents Label11 As System.Windows.Forms.Label
     Friend WithEvents lblTotQty As System.Windows.Forms.Label
-    Friend WithEvents ToolStripBtnprint As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripBtnSend As System.Windows.Forms.ToolStripButton
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents LblNo As System.Windows.Forms.Label
     Friend WithEvents txtUnicode As System.Windows.Forms.TextBox

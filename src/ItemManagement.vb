@@ -64,7 +64,7 @@ L0:
                     TxtSGST.Text = Trim(.CurrentRow.Cells(7).Value)
                     TxtCGST.Text = Trim(.CurrentRow.Cells(9).Value)
                     ' Flag is stored as the text "1" or "0".
-                    CheckBox1.Checked = IIf(Trim(.CurrentRow.Cells(10).Value) = "1", True, False)
+                    CheckBox1.Checked = (Trim(.CurrentRow.Cells(10).Value) = "1")
                     txtStk.Text = Trim(.CurrentRow.Cells(11).Value)
 
                     TxtHSNCode.Text = Trim(.CurrentRow.Cells(12).Value)
@@ -92,7 +92,7 @@ L0:
         End If
 
         DataGridView1.Enabled = True
-        Dim msgresult As Short
+        Dim msgresult As MsgBoxResult
         procflag = "D"
         TxtItemCode.Focus()
         If procflag = "D" Then
@@ -124,7 +124,6 @@ L0:
         With DataGridView1
             .ReadOnly = True
             .RowHeadersVisible = False
-            .RowHeadersVisible = False
             .EnableHeadersVisualStyles = False
             .ColumnHeadersDefaultCellStyle.BackColor = Color.Orange
             .ColumnHeadersDefaultCellStyle.ForeColor = Color.Black
@@ -137,7 +136,7 @@ L0:
         ' Lists the serial ports present at load. Ports plugged in later appear only after the
         ' form is reopened.
         For xx As Int16 = 0 To My.Computer.Ports.SerialPortNames.Count - 1
-            cmbPort.Items.Add(My.Computer.Ports.SerialPortNames(xx).ToString)
+            cmbPort.Items.Add(My.Computer.Ports.SerialPortNames(xx))
         Next
 
         Me.KeyPreview = True
@@ -193,7 +192,7 @@ L0:
         MsgBox(Err.Description, MsgBoxStyle.OkOnly, "Error!")
     End Sub
 
-    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripBtnprint.Click
+    Private Sub ToolStripBtnSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripBtnSend.Click
 
         ' Nothing is sent until a port is chosen.
         If cmbPort.Text.Length > 0 Then
@@ -229,7 +228,7 @@ L0:
     ''' </summary>
     Private Sub SaveRec()
         On Error GoTo L0
-        Dim msgresult As Short
+        Dim msgresult As MsgBoxResult
         If Val(TxtItemCode.Text) = 0 Then
             MsgBox("Please enter Item Code!", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Error!")
             TxtItemCode.Focus()
@@ -368,7 +367,7 @@ L0:
         System.Windows.Forms.SendKeys.Send("%+")
     End Sub
 
-    Private Sub TxtVat_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtSGST.KeyPress, TxtCGST.KeyPress, TxtDiscount.KeyPress, TxtRate1.KeyPress, TxtRate2.KeyPress, TxtRate3.KeyPress, txtStk.KeyPress
+    Private Sub TxtNumber_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtSGST.KeyPress, TxtCGST.KeyPress, TxtDiscount.KeyPress, TxtRate1.KeyPress, TxtRate2.KeyPress, TxtRate3.KeyPress, txtStk.KeyPress
         If e.KeyChar = "." Then Exit Sub
         ' Only digits, '.' (46) and backspace (8) pass. A minus sign cannot be typed. Several dots
         ' can, and Val stops at the second, so "1.2.3" saves as 1.2.

@@ -110,7 +110,7 @@ Public Class ItemTests
         AddItem("rice", 0)
         UI.Run(Sub()
                    Form.cmbPort.Text = "BBP"
-                   Form.ToolStripBtnprint.PerformClick()
+                   Form.ToolStripBtnSend.PerformClick()
                End Sub)
         Assert.Equal(TextFile("PRODUCTS.txt"), IO.File.ReadAllText(IO.Path.Combine(UI.Machine, "PRODUCTS.txt")))
         Assert.Contains("Data Send Successfully", UI.Shown)
