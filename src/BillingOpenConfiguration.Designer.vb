@@ -26,7 +26,7 @@ Partial Class BillingOpenConfiguration
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(BillingOpenConfiguration))
         Me.ToolStrip = New System.Windows.Forms.ToolStrip
         Me.SaveToolStripButton = New System.Windows.Forms.ToolStripButton
-        Me.PrintToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.ToolStripBtnSend = New System.Windows.Forms.ToolStripButton
         Me.ToolTip = New System.Windows.Forms.ToolTip(Me.components)
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.OptDailyReset = New System.Windows.Forms.RadioButton
@@ -74,7 +74,7 @@ Partial Class BillingOpenConfiguration
         '
         'ToolStrip
         '
-        Me.ToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SaveToolStripButton, Me.PrintToolStripButton})
+        Me.ToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SaveToolStripButton, Me.ToolStripBtnSend})
         Me.ToolStrip.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip.Name = "ToolStrip"
         Me.ToolStrip.Size = New System.Drawing.Size(462, 25)
@@ -90,15 +90,15 @@ Partial Class BillingOpenConfiguration
         Me.SaveToolStripButton.Size = New System.Drawing.Size(23, 22)
         Me.SaveToolStripButton.Text = "Save"
         '
-        'PrintToolStripButton
+        'ToolStripBtnSend
         '
-        Me.PrintToolStripButton.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
-        Me.PrintToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.PrintToolStripButton.Image = CType(resources.GetObject("PrintToolStripButton.Image"), System.Drawing.Image)
-        Me.PrintToolStripButton.ImageTransparentColor = System.Drawing.Color.Black
-        Me.PrintToolStripButton.Name = "PrintToolStripButton"
-        Me.PrintToolStripButton.Size = New System.Drawing.Size(23, 22)
-        Me.PrintToolStripButton.Text = "Send To BBP"
+        Me.ToolStripBtnSend.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.ToolStripBtnSend.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.ToolStripBtnSend.Image = CType(resources.GetObject("ToolStripBtnSend.Image"), System.Drawing.Image)
+        Me.ToolStripBtnSend.ImageTransparentColor = System.Drawing.Color.Black
+        Me.ToolStripBtnSend.Name = "ToolStripBtnSend"
+        Me.ToolStripBtnSend.Size = New System.Drawing.Size(23, 22)
+        Me.ToolStripBtnSend.Text = "Send To BBP"
         '
         'GroupBox1
         '
@@ -543,7 +543,7 @@ Partial Class BillingOpenConfiguration
 
     End Sub
     Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
-    Friend WithEvents PrintToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripBtnSend As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStrip As System.Windows.Forms.ToolStrip
     Friend WithEvents SaveToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox

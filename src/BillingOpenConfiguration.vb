@@ -150,7 +150,7 @@ ErrDesc:
 
         Dim I As Int16
         For I = 0 To My.Computer.Ports.SerialPortNames.Count - 1
-            cmbPort.Items.Add(My.Computer.Ports.SerialPortNames(I).ToString)
+            cmbPort.Items.Add(My.Computer.Ports.SerialPortNames(I))
         Next
 
 
@@ -223,31 +223,31 @@ ErrDesc:
                         End Select
                     Case "04"
                         t = Str(2).Trim
-                        CHKUSERDEF.Checked = IIf(t = "00", True, False)
+                        CHKUSERDEF.Checked = (t = "00")
                     Case "05"
                         ' For records 05, 06 and 12 the user text is in Str(1), and record 12
                         ' holds the percentage in Str(2).
-                        TxtFieldName.Text = Str(1).ToString.Trim
+                        TxtFieldName.Text = Str(1).Trim
                     Case "06"
-                        TxtMaxLimit.Text = Str(1).ToString.Trim
+                        TxtMaxLimit.Text = Str(1).Trim
                     Case "07"
                         t = Str(2).Trim
-                        chkKitOrdT.Checked = IIf(t = "00", True, False)
+                        chkKitOrdT.Checked = (t = "00")
                     Case "08"
                         t = Str(2).Trim
-                        chkKOT.Checked = IIf(t = "00", True, False)
+                        chkKOT.Checked = (t = "00")
                     Case "09"
                         t = Str(2).Trim
-                        CheckBox4.Checked = IIf(t = "00", True, False)
+                        CheckBox4.Checked = (t = "00")
                     Case "10"
                         t = Str(2).Trim
-                        CheckBox6.Checked = IIf(t = "00", True, False)
+                        CheckBox6.Checked = (t = "00")
                     Case "11"
                         t = Str(2).Trim
-                        CheckBox5.Checked = IIf(t = "00", True, False)
+                        CheckBox5.Checked = (t = "00")
                     Case "12"
                         txtOthChg.Text = Str(1).Trim
-                        TxtOtherChargePercentage.Text = Str(2).ToString.Trim
+                        TxtOtherChargePercentage.Text = Str(2).Trim
 
                 End Select
             End If
@@ -263,7 +263,7 @@ ErrDesc:
     ''' This sends CONFIG.txt as the last Save wrote it, so changes not yet saved are not sent.
     ''' Nothing happens until a port is chosen.
     ''' </summary>
-    Private Sub PrintToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripButton.Click
+    Private Sub ToolStripBtnSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripBtnSend.Click
         If cmbPort.Text.Length > 0 Then
             Dim Ppm As New PC2M.PC2M
             Ppm.UploadData(gAppPath & "\textfile\CONFIG.txt", cmbPort.Text, gBaudRate)

@@ -71,7 +71,7 @@ Partial Class frmHeaderFooter
         Me.Btn_Exit = New System.Windows.Forms.Button
         Me.cmbPort = New System.Windows.Forms.ComboBox
         Me.ToolStrip1 = New System.Windows.Forms.ToolStrip
-        Me.ToolStripBtnprint = New System.Windows.Forms.ToolStripButton
+        Me.ToolStripBtnSend = New System.Windows.Forms.ToolStripButton
         Me.Panel1.SuspendLayout()
         Me.ToolStrip1.SuspendLayout()
         Me.SuspendLayout()
@@ -573,22 +573,22 @@ Partial Class frmHeaderFooter
         '
         'ToolStrip1
         '
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripBtnprint})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripBtnSend})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip1.Name = "ToolStrip1"
         Me.ToolStrip1.Size = New System.Drawing.Size(864, 25)
         Me.ToolStrip1.TabIndex = 82
         Me.ToolStrip1.Text = "ToolStrip1"
         '
-        'ToolStripBtnprint
+        'ToolStripBtnSend
         '
-        Me.ToolStripBtnprint.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
-        Me.ToolStripBtnprint.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripBtnprint.Image = CType(resources.GetObject("ToolStripBtnprint.Image"), System.Drawing.Image)
-        Me.ToolStripBtnprint.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripBtnprint.Name = "ToolStripBtnprint"
-        Me.ToolStripBtnprint.Size = New System.Drawing.Size(23, 22)
-        Me.ToolStripBtnprint.Text = "Send To BBP"
+        Me.ToolStripBtnSend.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.ToolStripBtnSend.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.ToolStripBtnSend.Image = CType(resources.GetObject("ToolStripBtnSend.Image"), System.Drawing.Image)
+        Me.ToolStripBtnSend.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripBtnSend.Name = "ToolStripBtnSend"
+        Me.ToolStripBtnSend.Size = New System.Drawing.Size(23, 22)
+        Me.ToolStripBtnSend.Text = "Send To BBP"
         '
         'frmHeaderFooter
         '
@@ -654,7 +654,7 @@ Partial Class frmHeaderFooter
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
     Friend WithEvents cmbPort As System.Windows.Forms.ComboBox
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
-    Friend WithEvents ToolStripBtnprint As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripBtnSend As System.Windows.Forms.ToolStripButton
     Friend WithEvents ComboBox10 As System.Windows.Forms.ComboBox
     Friend WithEvents ComboBox9 As System.Windows.Forms.ComboBox
     Friend WithEvents ComboBox8 As System.Windows.Forms.ComboBox

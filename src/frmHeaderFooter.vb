@@ -22,7 +22,7 @@ Public Class frmHeaderFooter
         ' The port list is filled once at load, so a port connected later does not appear until
         ' the form is reopened.
         For i = 0 To My.Computer.Ports.SerialPortNames.Count - 1
-            cmbPort.Items.Add(My.Computer.Ports.SerialPortNames.Item(i).ToString)
+            cmbPort.Items.Add(My.Computer.Ports.SerialPortNames.Item(i))
         Next i
         ' The 2INCH version allows 32 characters per line and any other allows 48. This width must
         ' stay equal to the one passed to AlignCenter when saving.
@@ -46,46 +46,46 @@ Public Class frmHeaderFooter
                 Dim bSrno As Double = Val(hDataset.Item("srno").ToString)
                 If bSrno = 1 Then
                     txtHeader1.Text = bData
-                    CheckBox1.Checked = IIf(Trim(hDataset.Item("TF").ToString) = "T", True, False)
+                    CheckBox1.Checked = (Trim(hDataset.Item("TF").ToString) = "T")
                     ' Font size is stored as the combo index times ten and divided back here. For
                     ' example, "BOLD-SMALL" is index 3, saved as "30", and loads as 30 / 10 = 3. A
                     ' non-numeric FontSize throws and ends the whole load in the Catch below.
                     ComboBox1.SelectedIndex = Trim(hDataset.Item("FontSize").ToString) / 10
                 ElseIf bSrno = 2 Then
                     txtHeader2.Text = bData
-                    CheckBox2.Checked = IIf(Trim(hDataset.Item("TF").ToString) = "T", True, False)
+                    CheckBox2.Checked = (Trim(hDataset.Item("TF").ToString) = "T")
                     ComboBox2.SelectedIndex = Trim(hDataset.Item("FontSize").ToString) / 10
                 ElseIf bSrno = 3 Then
                     txtHeader3.Text = bData
-                    CheckBox3.Checked = IIf(Trim(hDataset.Item("TF").ToString) = "T", True, False)
+                    CheckBox3.Checked = (Trim(hDataset.Item("TF").ToString) = "T")
                     ComboBox3.SelectedIndex = Trim(hDataset.Item("FontSize").ToString) / 10
                 ElseIf bSrno = 4 Then
                     txtHeader4.Text = bData
-                    CheckBox4.Checked = IIf(Trim(hDataset.Item("TF").ToString) = "T", True, False)
+                    CheckBox4.Checked = (Trim(hDataset.Item("TF").ToString) = "T")
                     ComboBox4.SelectedIndex = Trim(hDataset.Item("FontSize").ToString) / 10
                 ElseIf bSrno = 5 Then
                     txtHeader5.Text = bData
-                    CheckBox5.Checked = IIf(Trim(hDataset.Item("TF").ToString) = "T", True, False)
+                    CheckBox5.Checked = (Trim(hDataset.Item("TF").ToString) = "T")
                     ComboBox5.SelectedIndex = Trim(hDataset.Item("FontSize").ToString) / 10
                 ElseIf bSrno = 6 Then
                     txtHeader6.Text = bData
-                    CheckBox6.Checked = IIf(Trim(hDataset.Item("TF").ToString) = "T", True, False)
+                    CheckBox6.Checked = (Trim(hDataset.Item("TF").ToString) = "T")
                     ComboBox6.SelectedIndex = Trim(hDataset.Item("FontSize").ToString) / 10
                 ElseIf bSrno = 7 Then
                     txtHeader7.Text = bData
-                    CheckBox7.Checked = IIf(Trim(hDataset.Item("TF").ToString) = "T", True, False)
+                    CheckBox7.Checked = (Trim(hDataset.Item("TF").ToString) = "T")
                     ComboBox7.SelectedIndex = Trim(hDataset.Item("FontSize").ToString) / 10
                 ElseIf bSrno = 8 Then
                     txtHeader8.Text = bData
-                    CheckBox8.Checked = IIf(Trim(hDataset.Item("TF").ToString) = "T", True, False)
+                    CheckBox8.Checked = (Trim(hDataset.Item("TF").ToString) = "T")
                     ComboBox8.SelectedIndex = Trim(hDataset.Item("FontSize").ToString) / 10
                 ElseIf bSrno = 9 Then
                     txtHeader9.Text = bData
-                    CheckBox9.Checked = IIf(Trim(hDataset.Item("TF").ToString) = "T", True, False)
+                    CheckBox9.Checked = (Trim(hDataset.Item("TF").ToString) = "T")
                     ComboBox9.SelectedIndex = Trim(hDataset.Item("FontSize").ToString) / 10
                 ElseIf bSrno = 10 Then
                     txtHeader10.Text = bData
-                    CheckBox10.Checked = IIf(Trim(hDataset.Item("TF").ToString) = "T", True, False)
+                    CheckBox10.Checked = (Trim(hDataset.Item("TF").ToString) = "T")
                     ComboBox10.SelectedIndex = Trim(hDataset.Item("FontSize").ToString) / 10
                 End If
             End While
@@ -98,17 +98,15 @@ Public Class frmHeaderFooter
     '*********************************************************************************************
     Private Sub Btn_Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Save.Click
 
-        Dim Response As String
-        Dim strConnect As String
+        Dim Response As MsgBoxResult
 
         Response = MsgBox("Do You Want save Record ?", vbQuestion + vbYesNo, "Confirmation !")
-        ' 7 is the No answer.
-        If Response = 7 Then Exit Sub
+        If Response = MsgBoxResult.No Then Exit Sub
         On Error GoTo tagErrSave
         Dim hstrpara2 As String = Nothing
         Dim hTF As String = Nothing
         Dim htext As String = Nothing
-        strConnect = Open_DB_Connection()
+        Open_DB_Connection()
 
         Dim tcmd As OleDbCommand
         ' Every row is removed before the ten inserts. No transaction wraps them, so an error on
@@ -166,10 +164,9 @@ tagErrSave:
     '*********************************************************************************************
     '*********************************************************************************************
     Private Sub Btn_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Exit.Click
-        Dim Response As Short
+        Dim Response As MsgBoxResult
         Response = MsgBox("Do U Want to Exit?", vbYesNo, "Confirmation")   'Display message.
-        ' 6 is the Yes answer.
-        If Response = 6 Then 'MsgBoxResult.Yes = 6
+        If Response = MsgBoxResult.Yes Then
             Me.Close()
             Exit Sub
         Else
@@ -178,7 +175,7 @@ tagErrSave:
     End Sub
     '*********************************************************************************************
     '*********************************************************************************************
-    Private Sub ToolStripBtnprint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripBtnprint.Click
+    Private Sub ToolStripBtnSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripBtnSend.Click
         ' If no port is chosen, nothing is sent and no message is shown.
         If cmbPort.Text.Length > 0 Then
             ' The HEADER.txt path built here is the same one passed to UploadData below.

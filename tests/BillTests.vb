@@ -27,7 +27,7 @@ Public Class BillTests
                    Assert.Equal({True, True, True, True, True, False}, {f.OptDailyReset.Checked, f.RBOFF50.Checked, f.RbPreTaxDiscPer.Checked, f.CHKUSERDEF.Checked, f.chkKOT.Checked, f.chkKitOrdT.Checked})
                    Assert.Equal({"TABLE", "7", "PACKING", "05.00"}, {f.TxtFieldName.Text, f.TxtMaxLimit.Text, f.txtOthChg.Text, f.TxtOtherChargePercentage.Text})
                    f.cmbPort.Text = "BBP"
-                   f.PrintToolStripButton.PerformClick()
+                   f.ToolStripBtnSend.PerformClick()
                End Sub)
         Assert.Equal(TextFile("CONFIG.txt"), IO.File.ReadAllText(IO.Path.Combine(UI.Machine, "CONFIG.txt")))
         Assert.Contains("Data Send Successfully", UI.Shown)
@@ -39,7 +39,7 @@ Public Class BillTests
                    Forms.BillingOpenConfiguration.Show()
                    Forms.BillingOpenConfiguration.OptDailyReset.Checked = True
                    Forms.BillingOpenConfiguration.SaveToolStripButton.PerformClick()
-                   Forms.BillingOpenConfiguration.PrintToolStripButton.PerformClick()
+                   Forms.BillingOpenConfiguration.ToolStripBtnSend.PerformClick()
                End Sub)
         Assert.StartsWith("$T1,0,0,0,", TextFile("CONFIG.txt"))
         Assert.Contains("02,ROUND BILL AMOUNT   ,00@" & vbCrLf & "03,DISCOUNT TYPE       ,00@", TextFile("BILLCONF.csv"))
@@ -74,7 +74,7 @@ Public Class BillTests
                    Assert.Equal(3, f.ComboBox1.SelectedIndex)
                    Assert.True(f.CheckBox1.Checked)
                    f.cmbPort.Text = "BBP"
-                   f.ToolStripBtnprint.PerformClick()
+                   f.ToolStripBtnSend.PerformClick()
                End Sub)
         Assert.Equal(TextFile("HEADER.txt"), IO.File.ReadAllText(IO.Path.Combine(UI.Machine, "HEADER.txt")))
     End Sub
