@@ -18,14 +18,12 @@ Module MdlFileHandling
     ''' debug output.
     ''' </summary>
     Public Function Open_DB_Connection() As String
-        Dim DB_Name As String
         Try
-            DB_Name = StrDBName
             ' ConnectionString cannot be changed on an open OleDbConnection, so any earlier
             ' connection is closed before it is rebuilt.
             If cn.State = ConnectionState.Open Then cn.Close()
 
-            cn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & DB_Name & ";Persist Security Info=True;Jet OLEDB:Database Password=<DB_PASSWORD>"
+            cn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & StrDBName & ";Persist Security Info=True;Jet OLEDB:Database Password=<DB_PASSWORD>"
 
             cn.Open()
             Return "Success"
@@ -52,12 +50,12 @@ Module MdlFileHandling
     ''' so a longer ArgChar never matches. An empty ArgString returns Nothing, not "".
     ''' </summary>
     Public Function RemoveString(ByVal ArgString As String, ByVal ArgChar As String) As String
-        Dim Chr As Long
+        Dim i As Long
         Dim _String As String = Nothing
-        For Chr = 1 To Len(ArgString)
-            If Mid(ArgString, Chr, 1) = ArgChar Then
+        For i = 1 To Len(ArgString)
+            If Mid(ArgString, i, 1) = ArgChar Then
             Else
-                _String = _String + Mid(ArgString, Chr, 1)
+                _String = _String + Mid(ArgString, i, 1)
             End If
         Next
         Return _String
@@ -117,8 +115,6 @@ Module MdlFileHandling
     ''' </summary>
     Public Sub CreateProductText()
         On Error GoTo L0
-        Dim contentBytes(1500) As Byte
-
         Dim preContent As String = "$PITEM DETAILS                                                                                                                                               @" & vbNewLine
         'create the content to put into the file
         Dim objData As OleDb.OleDbDataReader = Nothing
@@ -163,7 +159,6 @@ L0:
     ''' </summary>
     Public Sub CreateBarcodeText()
         On Error GoTo L0
-        Dim contentBytes(1500) As Byte
         Dim preContent As String = "$Barcode                 @" & vbNewLine
         'create the content to put into the file
         Dim objData As OleDb.OleDbDataReader = Nothing
@@ -212,7 +207,6 @@ L0:
             mcounter += 1
         End While
         objData.Close()
-        mcounter += 1
         c = c & Chr(4)
         ' Deleted first because AppendAllText would otherwise add to the old file.
         If File.Exists(My.Application.Info.DirectoryPath & "\" & "textfile" & "\" & "HEADER.txt") Then
@@ -257,7 +251,6 @@ L0:
     Public Sub CreateOpText()
         On Error GoTo L0
         Dim preContent As String = "$AOPERATORS           @" & vbNewLine
-        Dim emptycontent As String = preContent
         Dim objData As OleDb.OleDbDataReader = Nothing
         tDataRtn.DataLoader("Select * from agent order by usercode", objData)
         While objData.Read
@@ -269,7 +262,6 @@ L0:
             preContent = preContent & "@" & vbNewLine
         End While
         objData.Close()
-        emptycontent = emptycontent & Chr(4)
         preContent = preContent & Chr(4)
         If File.Exists(My.Application.Info.DirectoryPath & "\" & "textfile" & "\" & "AGENTS.txt") Then
             File.Delete(My.Application.Info.DirectoryPath & "\" & "textfile" & "\" & "AGENTS.txt")
@@ -355,7 +347,6 @@ L0:
             xlApp.Quit()
             releaseObject(xlApp)
             ExpProduct = 0
-            ExpProduct = 0
         Finally
             If cn IsNot Nothing Then cn.Close()
             cn = Nothing
@@ -428,7 +419,6 @@ L0:
             MessageBox.Show(ex.Message)
             xlApp.Quit()
             releaseObject(xlApp)
-            ExpUnit = 0
             ExpUnit = 0
         Finally
             If cn IsNot Nothing Then cn.Close()
@@ -582,13 +572,13 @@ L0:
             If File.Exists(TextFile) Then
                 mRead = New StreamReader(TextFile)
                 While Not mRead.Peek = -1
-                    ' Chr(Asc(",")) is just the comma. A line with fewer than 12 fields throws,
-                    ' which ends the import with False and keeps the rows already written.
-                    strArr = mRead.ReadLine.Replace("@", "").Split(New Char() {Chr(Asc(","))})
+                    ' A line with fewer than 12 fields throws, which ends the import with False and
+                    ' keeps the rows already written.
+                    strArr = mRead.ReadLine.Replace("@", "").Split(New Char() {","c})
                     If mCounter > 1 Then
-                        If Val(strArr(0).ToString) > 0 Then
-                            tDataRtn.ExecNoQry("delete from itemmanagement where ItemCode=" & Val(strArr(0).ToString))
-                            tDataRtn.ExecNoQry(" Insert Into itemmanagement(ItemCode,ItemName,UName,ItemUnit,Vat,STax,Discount,Rate1,rate2,rate3,Flag,Stock)  values(" & Val(strArr(0).ToString) & ",'" & Mid(strArr(1).ToString.ToUpper.Trim, 1, 20).Replace("'", "''") & "','" & Mid(strArr(2).ToString.Trim, 1, 32).Replace("'", "''") & "'," & Val(strArr(3).ToString) & "," & Val(strArr(4).ToString) & "," & Val(strArr(5).ToString) & "," & Val(strArr(6).ToString) & "," & Val(strArr(7).ToString) & "," & Val(strArr(8).ToString) & "," & Val(strArr(9).ToString) & ",'" & Val(strArr(10).ToString) & "'," & Val(Trim(strArr(11).ToString)) & ")")
+                        If Val(strArr(0)) > 0 Then
+                            tDataRtn.ExecNoQry("delete from itemmanagement where ItemCode=" & Val(strArr(0)))
+                            tDataRtn.ExecNoQry(" Insert Into itemmanagement(ItemCode,ItemName,UName,ItemUnit,Vat,STax,Discount,Rate1,rate2,rate3,Flag,Stock)  values(" & Val(strArr(0)) & ",'" & Mid(strArr(1).ToUpper.Trim, 1, 20).Replace("'", "''") & "','" & Mid(strArr(2).Trim, 1, 32).Replace("'", "''") & "'," & Val(strArr(3)) & "," & Val(strArr(4)) & "," & Val(strArr(5)) & "," & Val(strArr(6)) & "," & Val(strArr(7)) & "," & Val(strArr(8)) & "," & Val(strArr(9)) & ",'" & Val(strArr(10)) & "'," & Val(Trim(strArr(11))) & ")")
                         End If
                     End If
                     mCounter += 1
@@ -617,11 +607,11 @@ L0:
             If File.Exists(TextFile) Then
                 mRead = New StreamReader(TextFile)
                 While Not mRead.Peek = -1
-                    strArr = mRead.ReadLine.Replace("@", "").Split(New Char() {Chr(Asc(","))})
+                    strArr = mRead.ReadLine.Replace("@", "").Split(New Char() {","c})
                     If mCounter > 1 Then
-                        If Val(strArr(0).ToString) > 0 Then
-                            tDataRtn.ExecNoQry("delete from Units where ucode=" & Val(strArr(0).ToString))
-                            tDataRtn.ExecNoQry(" Insert Into Units(UCode,UName,UmName,USymbol,UFrac)  values(" & Val(strArr(0).ToString) & ",'" & Mid(strArr(1).ToString.Trim, 1, 20).Replace("'", "''") & "','" & RetStrin(strArr(2).ToString.Trim, 15).Replace("'", "''") & "','" & Mid(strArr(3).ToString.Trim, 1, 5).Replace("'", "''") & "'," & Val(strArr(4).ToString) & ")")
+                        If Val(strArr(0)) > 0 Then
+                            tDataRtn.ExecNoQry("delete from Units where ucode=" & Val(strArr(0)))
+                            tDataRtn.ExecNoQry(" Insert Into Units(UCode,UName,UmName,USymbol,UFrac)  values(" & Val(strArr(0)) & ",'" & Mid(strArr(1).Trim, 1, 20).Replace("'", "''") & "','" & RetStrin(strArr(2).Trim, 15).Replace("'", "''") & "','" & Mid(strArr(3).Trim, 1, 5).Replace("'", "''") & "'," & Val(strArr(4)) & ")")
                         End If
                     End If
                     mCounter += 1
@@ -642,7 +632,6 @@ L0:
     ''' </summary>
     Public Function AlignCenterUni(ByVal vStr As String, ByVal vSpace As Integer) As String
         Dim Ascii1 As Int16
-        Dim contentBytes(1500) As Byte
         vStr = Trim(vStr)
         If Len(Trim(vStr)) <= 0 Then Return ""
         Ascii1 = UTF8.GetByteCount(vStr)
@@ -661,7 +650,7 @@ L0:
     ''' </summary>
     Public Function RetStrin(ByVal tString As String, ByVal ArgLen As String) As String
         Dim mLen As Int16
-        Dim contentBytes(1500) As Byte
+        Dim contentBytes() As Byte
         If Len(Trim(tString)) < 0 Then Return ""
         mLen = UTF8.GetByteCount(tString)
         If mLen < ArgLen Then
