@@ -6,7 +6,7 @@ Imports System.IO
 
 Public Class Download
     Private Sub BtnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOk.Click
-        Dim fDestination, text As String
+        Dim tHeader, text As String
         lblStatus.Text = ""
         Try
             ' If this option is checked but the path is empty, no branch runs and nothing happens.
@@ -25,7 +25,7 @@ Public Class Download
                 objread.DownLoad(gAppPath & "\Backup\" & "Recdata.CSV", "D", cmbPort.Text, gBaudRate)
 
                 If File.Exists(gAppPath & "\Backup\" & "Recdata.CSV") = True Then
-                    fDestination = ""
+                    tHeader = ""
                     ' AppendAllText adds to an existing file, so the target is deleted first;
                     ' otherwise the new data would follow the old contents.
                     If File.Exists(txtFilePath.Text) = True Then
@@ -34,15 +34,14 @@ Public Class Download
                     ' If there is no Config.ini, the CSV is written with no header line.
                     If File.Exists(My.Application.Info.DirectoryPath & "\Config.ini") Then
                         Dim ObjIni As New ReadIni(My.Application.Info.DirectoryPath & "\Config.ini")
-                        fDestination = Space(25)
                         ' If BILLHEADER is missing, the empty default still leaves a blank first
                         ' line, because a newline is always added.
-                        fDestination = ObjIni.GetString("Parameters ", "BILLHEADER", "")
-                        fDestination = fDestination & vbNewLine
+                        tHeader = ObjIni.GetString("Parameters ", "BILLHEADER", "")
+                        tHeader = tHeader & vbNewLine
                     End If
 
                     text = File.ReadAllText(gAppPath & "\Backup\" & "Recdata.CSV")
-                    text = fDestination + text
+                    text = tHeader + text
                     File.AppendAllText(txtFilePath.Text, text)
                     MsgBox("File Generated Successfully!!!")
                 End If
@@ -60,19 +59,18 @@ Public Class Download
                 objKOT.DownLoad(gAppPath & "\Backup\" & "KOTRecdata.CSV", "B", cmbPort.Text, gBaudRate)
 
                 If File.Exists(gAppPath & "\Backup\" & "KOTRecdata.CSV") = True Then
-                    fDestination = ""
+                    tHeader = ""
                     If File.Exists(txtFilePath.Text) = True Then
                         File.Delete(txtFilePath.Text)
                     End If
                     If File.Exists(My.Application.Info.DirectoryPath & "\Config.ini") Then
                         Dim ObjIni As New ReadIni(My.Application.Info.DirectoryPath & "\Config.ini")
-                        fDestination = Space(25)
-                        fDestination = ObjIni.GetString("Parameters ", "KOTHEADER", "")
-                        fDestination = fDestination & vbNewLine
+                        tHeader = ObjIni.GetString("Parameters ", "KOTHEADER", "")
+                        tHeader = tHeader & vbNewLine
                     End If
 
                     text = File.ReadAllText(gAppPath & "\Backup\" & "KOTRecdata.CSV")
-                    text = fDestination + text
+                    text = tHeader + text
                     File.AppendAllText(txtFilePath.Text, text)
                     MsgBox("File Generated Successfully!!!")
                 End If
@@ -156,10 +154,8 @@ Public Class Download
     End Sub
 
     Private Sub BtnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCancel.Click
-        Dim iResponse As Short = MsgBox("do you want to cancel", MsgBoxStyle.YesNo, "Confirmation")
-        ' MsgBox returns a MsgBoxResult, and Yes has the value 6 in both enums, so this comparison
-        ' holds.
-        If iResponse = DialogResult.Yes Then
+        Dim iResponse As MsgBoxResult = MsgBox("do you want to cancel", MsgBoxStyle.YesNo, "Confirmation")
+        If iResponse = MsgBoxResult.Yes Then
             Me.Close()
         End If
     End Sub
@@ -168,7 +164,7 @@ Public Class Download
         Dim i As Int16
         ' The port list is read once at load; a port plugged in later needs the form reopened.
         For i = 0 To My.Computer.Ports.SerialPortNames.Count - 1
-            Me.cmbPort.Items.Add(My.Computer.Ports.SerialPortNames.Item(i).ToString)
+            Me.cmbPort.Items.Add(My.Computer.Ports.SerialPortNames.Item(i))
         Next i
         ' The OK handlers write into Backup and textfile, so both folders must exist beforehand.
         If System.IO.Directory.Exists(gAppPath & "\Backup") = False Then
@@ -186,7 +182,7 @@ Public Class Download
         saveFileDialog1.ShowDialog()
         ' On cancel the new dialog's FileName stays empty, so the current path is kept.
         If saveFileDialog1.FileName.Trim.Length > 0 Then
-            txtFilePath.Text = saveFileDialog1.FileName.ToString
+            txtFilePath.Text = saveFileDialog1.FileName
         End If
     End Sub
 

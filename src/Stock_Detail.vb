@@ -2,7 +2,7 @@ Imports Microsoft.Office.Interop
 Public Class Stock_Detail
     Private TextToPrint As String
 
-    Private Sub FrmLogin_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub Stock_Detail_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Try
             If e.KeyCode = Keys.Enter Then
                 ' Enter is sent on as Tab so focus moves to the next control in tab order.

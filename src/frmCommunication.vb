@@ -18,7 +18,7 @@ Public Class frmCommunication
         Me.KeyPreview = True
 
         For i = 0 To My.Computer.Ports.SerialPortNames.Count - 1
-            cmbPort.Items.Add((My.Computer.Ports.SerialPortNames(i)).ToString)
+            cmbPort.Items.Add(My.Computer.Ports.SerialPortNames(i))
         Next
 
         ' Backup and textfile must exist before any button writes there, since the CSV paths below
@@ -58,10 +58,9 @@ Public Class frmCommunication
     End Sub
 
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
-        Dim Msg As Int16
+        Dim Msg As MsgBoxResult
 
-        ' MsgBox returns a MsgBoxResult, compared here with vbYes; any other answer leaves the
-        ' form open.
+        ' Any answer but Yes leaves the form open.
         Msg = MsgBox("Do U Want to Exit?", MsgBoxStyle.YesNo, "Confirmation")
         If Msg = vbYes Then
             Me.Close()

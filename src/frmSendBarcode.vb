@@ -1,22 +1,19 @@
 Imports System.IO
 
 Public Class frmSendBarcode
-#Region " VARIABLES "
-
     Private Sub FrmSendBarcode_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Windows.Forms.Keys.Enter Then
             ' Enter moves focus to the next control, as Tab would.
             SendKeys.Send("{TAB}")
         End If
     End Sub
-#End Region
     Private Sub FrmSendBarcode_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Lets the form see keys before the focused control, so the Enter handler above runs for
         ' every field.
         Me.KeyPreview = True
         Dim i As Short
         For i = 0 To My.Computer.Ports.SerialPortNames.Count - 1
-            cmbPort.Items.Add(My.Computer.Ports.SerialPortNames(i).ToString)
+            cmbPort.Items.Add(My.Computer.Ports.SerialPortNames(i))
         Next
         If Not Directory.Exists(gAppPath & "\Backup") Then
             Call Directory.CreateDirectory(gAppPath & "\Backup")
@@ -30,9 +27,9 @@ Public Class frmSendBarcode
 
 
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
-        Dim err As Short
-        err = MsgBox("Do U Want to Exit?", MsgBoxStyle.YesNo, "Confirmation")
-        If err = MsgBoxResult.Yes Then
+        Dim answer As MsgBoxResult
+        answer = MsgBox("Do U Want to Exit?", MsgBoxStyle.YesNo, "Confirmation")
+        If answer = MsgBoxResult.Yes Then
             Me.Close()
         End If
     End Sub
